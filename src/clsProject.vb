@@ -129,11 +129,11 @@ Partial Public Class clsProject
 #End Region
 
 #Region "Mouse Info"
-    Public Property MouseInfo_DownLeft As clsMouseInfo
-    Public Property MouseInfo_DownRight As clsMouseInfo
-    Public Property MouseInfo_Move As clsMouseInfo
-    Private Property MouseInfo_UpLeft As clsMouseInfo
-    Private Property MouseInfo_UpRight As clsMouseInfo
+    Public Property MouseInfo_DownLeft As New clsMouseInfo
+    Public Property MouseInfo_DownRight As New clsMouseInfo
+    Public Property MouseInfo_Move As New clsMouseInfo
+    Private Property MouseInfo_UpLeft As New clsMouseInfo
+    Private Property MouseInfo_UpRight As New clsMouseInfo
     Public Sub MouseInfo_DownSet(pt_win As Point, btt As MouseButtons)
         If btt = MouseButtons.Left Then
             MouseInfo_DownLeft.Active = True

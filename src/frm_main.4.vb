@@ -3,7 +3,7 @@ Imports System.Globalization
 Partial Public Class frm_main
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_main_Load(sender As Object, e As EventArgs)
+    Private Sub frm_main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'CUSTOM RENDERER
 
@@ -15,7 +15,7 @@ Partial Public Class frm_main
     ''' The order matters: the culture is set before the tool styles are initialised, and the About
     ''' box opens last. Because it is modal, this handler returns only after it is closed.
     ''' </summary>
-    Private Sub frm_main_Shown(sender As Object, e As EventArgs)
+    Private Sub frm_main_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         'SET DECIMAL SYMBOL TO DOT
 
