@@ -61,7 +61,7 @@ Public Class clsPdfRenderer
         Try
             _doc.Save(filename)
             Return True
-        Catch ex As IO.IOException
+        Catch ex As System.IO.IOException
             ' An IOException is reported to the user as the file being open elsewhere.
             MessageBox.Show("The PDF file is currently open." & vbCrLf &
                 "Please close it and try again.", "ValleTro",
@@ -667,10 +667,13 @@ Public Class clsPdfRenderer
 
         Else
             'Print text as multiline text or colored/filled text by an image
-            Using _bmp As Bitmap = mdl_tool_text.ToolText_GetBitmap(text, style_color, style_text, 1000)
+            Using _bmp As Bitmap = mdl_tool_text.ToolText_GetBitmap(text, style_color, style_text, 1000), _ms As New MemoryStream()
+                _bmp.Save(_ms, ImageFormat.Png)
+                ' Rewind the stream so XImage reads the PNG from its start.
+                _ms.Position = 0
                 ' Bitmap pixels divided by 100 give millimetres on the page, so 250 px wide prints
                 ' 2.5 mm wide.
-                Using _ximg = XImage.FromGdiPlusImage(_bmp)
+                Using _ximg = XImage.FromStream(_ms)
                     Dim _ptm As PointF
 
                     ' Any position not listed leaves _ptm at (0,0).

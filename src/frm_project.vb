@@ -309,7 +309,7 @@ Public Class frm_project
         ' Alpha blending is needed for the half-transparent colours. With depth test off, the draw
         ' order in Paint decides what lies on top.
         GL.Enable(EnableCap.Blend)
-        GL.BlendFunc(BlendingFactor.SrcAlpha, BlendingFactor.OneMinusSrcAlpha)
+        GL.BlendFunc(BlendingFactorSrc.SrcAlpha, BlendingFactorDest.OneMinusSrcAlpha)
 
         GL.ShadeModel(ShadingModel.Smooth)
         GL.ClearColor(CCBackgroundGL)
@@ -500,7 +500,7 @@ Public Class frm_project
         ' The matrix moves the pivot to the origin, rotates, flips and moves it back. This push is
         ' popped at the end only when is_transformated is set, so other objects keep the sheet
         ' matrix.
-        If obj.Rotation <> RotationAngle.A0 OrElse obj.FlippedHorizontally OrElse obj.FlippedVertically Then
+        If obj.Rotation <> Enum_ObjRotation.Rotate0 OrElse obj.FlippedHorizontally OrElse obj.FlippedVertically Then
             GL.PushMatrix()
 
             ' Text pivots on DrawInfo(0).XYWHR(0), so a rotated or flipped text needs at least one
@@ -517,7 +517,7 @@ Public Class frm_project
                 GL.Scale(If(obj.FlippedHorizontally, -1, 1), If(obj.FlippedHorizontally, 1, -1), 1)
             End If
 
-            If obj.Rotation <> RotationAngle.A0 Then
+            If obj.Rotation <> Enum_ObjRotation.Rotate0 Then
                 GL.Rotate(obj.Rotation, 0, 0, 1)
             End If
 
@@ -532,9 +532,9 @@ Public Class frm_project
 
         'DRAW OBJECT
         For Each draw_info As clsDrawInfo In obj.DrawInfo
-            ' Entries in state Normal are always drawn. Any other entry is drawn only when its
+            ' Entries in state Always are always drawn. Any other entry is drawn only when its
             ' state matches obj.DrawInfoState.
-            If draw_info.State <> clsDrawInfo.Enum_DrawInfoState.Normal AndAlso draw_info.State <> obj.DrawInfoState Then Continue For
+            If draw_info.State <> mdlDrawInfo.Enum_DrawInfoState.Always AndAlso draw_info.State <> obj.DrawInfoState Then Continue For
 
             If draw_info.Primitive = mdlDrawInfo.Enum_DrawInfoPrimitive.Line Then
                 For Each xywhr In draw_info.XYWHR
@@ -550,7 +550,7 @@ Public Class frm_project
                     If I > 0 Then
                         ' The simulation type is read from DrawNode(0) only, so a running power
                         ' line needs at least one node.
-                        If Project.Running AndAlso obj.IsPowerLine AndAlso obj.DrawNode(0).PowerSimuType = clsObject.Enum_ObjPowerLineSimuType.Blinking Then
+                        If Project.Running AndAlso obj.IsPowerLine AndAlso obj.DrawNode(0).PowerSimuType = mdlDrawNode.Enum_DrawNode_PowerType.TBD Then
                             Dim style_color_blink As clsStyleColor = draw_info.StyleColor.Clone
 
                             ' Moves the border colour 75% of the way toward grey 160. Example: R 0
@@ -676,7 +676,7 @@ Public Class frm_project
 
             ' Red marks an unlinked node only while the simulation runs. When it is stopped, every
             ' terminal shown is green.
-            If Project.Running AndAlso obj.DrawNode(I).Link = clsObject.Enum_ObjLink.Not Then
+            If Project.Running AndAlso obj.DrawNode(I).Link = 0 Then
                 'Draw Terminals RED NotLinked Node
                 If obj.IsPowerLineSchematic OrElse obj.IsPowerLineMounting Then
                     ' Power lines get terminals at their two end nodes only.
@@ -760,7 +760,7 @@ Public Class frm_project
                          ByVal style_color As clsStyleColor,
                          ByVal style_shape As clsStyleShape)
         ' A fully transparent or zero-size border draws nothing, and no stipple state is touched.
-        If style_color.BorderColor.A <= 0 OrElse style_shape.BorderSize = clsStyleShape.Enum_StyleShape_BorderSize.Zero Then Exit Sub
+        If style_color.BorderColor.A <= 0 OrElse style_shape.BorderSize = clsStyleShape.Enum_StyleShape_BorderSize.None Then Exit Sub
 
         Dim border_zoomed As Integer = style_shape.GetBorderSize
 
@@ -796,7 +796,7 @@ Public Class frm_project
         End If
 
         'Border Shape & Color
-        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.Zero Then
+        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.None Then
             Dim border_zoomed As Integer = style_shape.GetBorderSize
 
             GLBorderStyleSetStart(style_shape)
@@ -859,7 +859,7 @@ Public Class frm_project
             GL.End()
         End If
 
-        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.Zero Then
+        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.None Then
             Dim border_zoomed As Integer = style_shape.GetBorderSize
 
             GLBorderStyleSetStart(style_shape)
@@ -924,7 +924,7 @@ Public Class frm_project
             GL.End()
         End If
 
-        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.Zero Then
+        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.None Then
             Dim border_zoomed As Integer = style_shape.GetBorderSize
 
             GLBorderStyleSetStart(style_shape)
@@ -987,7 +987,7 @@ Public Class frm_project
         End If
 
         'Border Shape & Color
-        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.Zero Then
+        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.None Then
             Dim border_zoomed As Integer = style_shape.GetBorderSize
 
             'Border
@@ -1044,7 +1044,7 @@ Public Class frm_project
         End If
 
         'Border Shape & Color
-        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.Zero Then
+        If style_color.BorderColor.A > 0 AndAlso style_shape.BorderSize <> clsStyleShape.Enum_StyleShape_BorderSize.None Then
             'Border
             Dim border_zoomed As Integer = style_shape.GetBorderSize
 
@@ -1081,13 +1081,13 @@ Public Class frm_project
     End Sub
 
     Private Sub GLBorderStyleSetStart(ByVal style_shape As clsStyleShape)
-        If style_shape.BorderStyle = clsStyleShape.Enum_StyleShape_BorderStyle.Continue Then Exit Sub
+        If style_shape.BorderStyle = clsStyleShape.Enum_StyleShape_BorderStyle.Solid Then Exit Sub
 
         Dim size_zoomed As Integer = style_shape.GetBorderSize
 
         ' Only the enable bits are saved, so PopAttrib in GLBorderStyleSetEnd switches LineStipple
         ' off again while the pattern itself stays set. Start and End must be called in pairs with
-        ' the same style, because Continue skips both.
+        ' the same style, because Solid skips both.
         GL.PushAttrib(AttribMask.EnableBit)
 
         'Style
@@ -1108,7 +1108,7 @@ Public Class frm_project
         GL.Enable(EnableCap.LineStipple)
     End Sub
     Private Sub GLBorderStyleSetEnd(ByVal style_shape As clsStyleShape)
-        If style_shape.BorderStyle = clsStyleShape.Enum_StyleShape_BorderStyle.Continue Then Exit Sub
+        If style_shape.BorderStyle = clsStyleShape.Enum_StyleShape_BorderStyle.Solid Then Exit Sub
 
         GL.PopAttrib()
     End Sub

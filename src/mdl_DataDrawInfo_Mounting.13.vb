@@ -412,6 +412,87 @@ Partial Module mdl_DataDrawInfo_Mounting
             .StyleColor = New clsStyleColor(Color.Black, CCContactMod_ID),
             .StyleShape = New clsStyleShape})
     End Sub
+    ''' <summary>
+    ''' Same housing, screws and indicator as the 2NO sub. Both poles are normally closed, drawn
+    ''' like the right pole of the 1NO1NC sub: a fixed Always blade and a State0 bar at y = 6.
+    ''' </summary>
+    Public Sub SetDrawInfo_Mounting_DINDevContactorMod2P2NC(obj As clsObject)
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = -20, .Width = 10, .Height = 10},
+                                                         New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = 10, .Width = 10, .Height = 10}},
+            .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Back),
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = -10, .Width = 10, .Height = 20}},
+            .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Front),
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Line,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = -15, .X2 = 5, .Y2 = -15},
+                                                         New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = 10, .X2 = 5, .Y2 = 10},
+                                                         New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = 15, .X2 = 5, .Y2 = 15}},
+            .StyleColor = New clsStyleColor(CCContactMod_Lines, Color.Transparent),
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = -20, .Width = 10, .Height = 40}},
+            .StyleColor = New clsStyleColor().WithBlackTransparent,
+            .StyleShape = New clsStyleShape})
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, 18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, 18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, 13)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, -13)
+        ' Both blades, from x+1 at y 5.5 to x at y 8, sit in the Always list, so neither moves
+        ' between states.
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Line,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -4.5, .X2 = 0, .Y2 = -3},
+                                                         New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -1, .X2 = 0, .Y2 = 0.5},
+                                                         New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 5, .X2 = -2.5, .Y2 = 6},
+                                                         New clsDrawInfoXYWHR With {.X1 = -1.5, .Y1 = 5.5, .X2 = -2.5, .Y2 = 8},
+                                                         New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 8, .X2 = -2.5, .Y2 = 9},
+                                                         New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 5, .X2 = 2.5, .Y2 = 6},
+                                                         New clsDrawInfoXYWHR With {.X1 = 3.5, .Y1 = 5.5, .X2 = 2.5, .Y2 = 8},
+                                                         New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 8, .X2 = 2.5, .Y2 = 9}},
+            .StyleColor = New clsStyleColor,
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.State0,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+            .StyleColor = New clsStyleColor().WithBlackTransparent,
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.State1,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+            .StyleColor = New clsStyleColor(Color.Black, CCGold),
+            .StyleShape = New clsStyleShape})
+        ' The bars at y = 6 run from each upper stub end to x+1 and appear only in State0. No
+        ' State1 line entry exists, so State1 shows the bare blades.
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.State0,
+            .Primitive = Enum_DrawInfoPrimitive.Line,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 6, .X2 = -1.5, .Y2 = 6},
+                                                         New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 6, .X2 = 3.5, .Y2 = 6}},
+            .StyleColor = New clsStyleColor,
+            .StyleShape = New clsStyleShape})
+        obj.DrawInfo.Add(New clsDrawInfo With {
+            .State = Enum_DrawInfoState.Always,
+            .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+            .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = -5, .Y1 = -10, .Width = 10, .Height = 4.5}},
+            .StyleColor = New clsStyleColor(Color.Black, CCContactMod_ID),
+            .StyleShape = New clsStyleShape})
+    End Sub
 
 #End Region
 

@@ -121,6 +121,200 @@ Partial Module mdl_DataDrawInfo_Mounting
     End Sub
     ''' <summary>
     ''' Same housing, screws and indicator as the 2NO/2NC builder. All four poles are normally
+    ''' open, drawn like its poles 1 and 2. The same append-only and non-null rules apply.
+    ''' </summary>
+    Public Sub SetDrawInfo_Mounting_DINDevContactorMod4P4NO(ByVal obj As clsObject)
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -20, .Width = 20, .Height = 10},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 10, .Width = 20, .Height = 10}},
+          .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Back),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -10, .Width = 20, .Height = 20}},
+          .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Front),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -15, .X2 = 10, .Y2 = -15},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 10, .X2 = 10, .Y2 = 10},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 15, .X2 = 10, .Y2 = 15}},
+          .StyleColor = New clsStyleColor(CCContactMod_Lines, Color.Transparent),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -20, .Width = 20, .Height = 40}},
+          .StyleColor = New clsStyleColor().WithBlackTransparent(),
+          .StyleShape = New clsStyleShape()})
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, -13)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, 13)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, 7.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 7.5, 18)
+
+        ' Only stems and stubs are fixed here. Every blade depends on the state.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -4.5, .X2 = 0, .Y2 = -3},
+            New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -1, .X2 = 0, .Y2 = 0.5},
+            New clsDrawInfoXYWHR With {.X1 = -7.5, .Y1 = 5, .X2 = -7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -7.5, .Y1 = 8, .X2 = -7.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 5, .X2 = -2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 8, .X2 = -2.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 5, .X2 = 2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 8, .X2 = 2.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = 7.5, .Y1 = 5, .X2 = 7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 7.5, .Y1 = 8, .X2 = 7.5, .Y2 = 9}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+          .StyleColor = New clsStyleColor().WithBlackTransparent(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+          .StyleColor = New clsStyleColor(System.Drawing.Color.Black, CCGold),
+          .StyleShape = New clsStyleShape()})
+        ' In State0 every blade leans 1 to the left and stays clear of its stub.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -8.5, .Y1 = 5.5, .X2 = -7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -3.5, .Y1 = 5.5, .X2 = -2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 1.5, .Y1 = 5.5, .X2 = 2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 6.5, .Y1 = 5.5, .X2 = 7.5, .Y2 = 8}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        ' In State1 every blade leans only 0.5, and a bar at y 6 joins it to the stub end.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -8, .Y1 = 5.5, .X2 = -7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -8, .Y1 = 6, .X2 = -7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -3, .Y1 = 5.5, .X2 = -2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -3, .Y1 = 6, .X2 = -2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 2, .Y1 = 5.5, .X2 = 2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 2, .Y1 = 6, .X2 = 2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 7, .Y1 = 5.5, .X2 = 7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 7, .Y1 = 6, .X2 = 7.5, .Y2 = 6}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -10, .Width = 20, .Height = 4.5}},
+          .StyleColor = New clsStyleColor(Color.Black, CCContactMod_ID),
+          .StyleShape = New clsStyleShape()})
+    End Sub
+    ''' <summary>
+    ''' Same housing, screws and indicator as the 2NO/2NC builder. Poles 1 to 3 are normally open
+    ''' and pole 4 (x 7.5) is normally closed. The same append-only and non-null rules apply.
+    ''' </summary>
+    Public Sub SetDrawInfo_Mounting_DINDevContactorMod4P3NO1NC(ByVal obj As clsObject)
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -20, .Width = 20, .Height = 10},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 10, .Width = 20, .Height = 10}},
+          .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Back),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -10, .Width = 20, .Height = 20}},
+          .StyleColor = New clsStyleColor(Color.Transparent, CCContactMod_Front),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -15, .X2 = 10, .Y2 = -15},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 10, .X2 = 10, .Y2 = 10},
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = 15, .X2 = 10, .Y2 = 15}},
+          .StyleColor = New clsStyleColor(CCContactMod_Lines, Color.Transparent),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -20, .Width = 20, .Height = 40}},
+          .StyleColor = New clsStyleColor().WithBlackTransparent(),
+          .StyleShape = New clsStyleShape()})
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, -13)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, 13)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -7.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, -2.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 2.5, 18)
+
+        SetDrawInfo_Mounting_ScrewCompact(obj, 7.5, -18)
+        SetDrawInfo_Mounting_ScrewCompact(obj, 7.5, 18)
+
+        ' Only pole 4 gets a fixed blade here, tilted from x+1 at y 5.5, as the normally closed
+        ' contact.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -4.5, .X2 = 0, .Y2 = -3},
+            New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = -1, .X2 = 0, .Y2 = 0.5},
+            New clsDrawInfoXYWHR With {.X1 = -7.5, .Y1 = 5, .X2 = -7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -7.5, .Y1 = 8, .X2 = -7.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 5, .X2 = -2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -2.5, .Y1 = 8, .X2 = -2.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 5, .X2 = 2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 2.5, .Y1 = 8, .X2 = 2.5, .Y2 = 9},
+            New clsDrawInfoXYWHR With {.X1 = 7.5, .Y1 = 5, .X2 = 7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 8.5, .Y1 = 5.5, .X2 = 7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 7.5, .Y1 = 8, .X2 = 7.5, .Y2 = 9}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+          .StyleColor = New clsStyleColor().WithBlackTransparent(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -2, .Y1 = -3, .Width = 4, .Height = 2}},
+          .StyleColor = New clsStyleColor(System.Drawing.Color.Black, CCGold),
+          .StyleShape = New clsStyleShape()})
+        ' In State0 the blades of poles 1 to 3 lean 1 to the left, and pole 4 gets a tick at y 6
+        ' from the stub to x+1.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -8.5, .Y1 = 5.5, .X2 = -7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -3.5, .Y1 = 5.5, .X2 = -2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 1.5, .Y1 = 5.5, .X2 = 2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 7.5, .Y1 = 6, .X2 = 8.5, .Y2 = 6}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        ' In State1 the blades of poles 1 to 3 lean only 0.5 and are joined to the stub end by a
+        ' bar at y 6. Pole 4 draws no State1 entry, so only its fixed blade shows.
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = Enum_DrawInfoPrimitive.Line,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -8, .Y1 = 5.5, .X2 = -7.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -8, .Y1 = 6, .X2 = -7.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = -3, .Y1 = 5.5, .X2 = -2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = -3, .Y1 = 6, .X2 = -2.5, .Y2 = 6},
+            New clsDrawInfoXYWHR With {.X1 = 2, .Y1 = 5.5, .X2 = 2.5, .Y2 = 8},
+            New clsDrawInfoXYWHR With {.X1 = 2, .Y1 = 6, .X2 = 2.5, .Y2 = 6}},
+          .StyleColor = New clsStyleColor(),
+          .StyleShape = New clsStyleShape()})
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Rectangle,
+          .XYWHR = New List(Of clsDrawInfoXYWHR) From {
+            New clsDrawInfoXYWHR With {.X1 = -10, .Y1 = -10, .Width = 20, .Height = 4.5}},
+          .StyleColor = New clsStyleColor(Color.Black, CCContactMod_ID),
+          .StyleShape = New clsStyleShape()})
+    End Sub
+    ''' <summary>
+    ''' Same housing, screws and indicator as the 2NO/2NC builder. All four poles are normally
     ''' closed here. The same append-only and non-null rules apply.
     ''' </summary>
     Public Sub SetDrawInfo_Mounting_DINDevContactorMod4P4NC(ByVal obj As clsObject)

@@ -8,7 +8,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_1M2P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -4.5),
@@ -23,7 +23,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_1M2P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -4.5),
@@ -63,7 +63,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_1M2P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -4.5),
@@ -78,7 +78,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_1M2P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -4.5),
@@ -120,7 +120,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M2P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -135,7 +135,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M2P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -175,7 +175,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M2P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -190,7 +190,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M2P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -232,7 +232,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -247,7 +247,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -291,7 +291,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -306,7 +306,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_2M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -9),
@@ -348,7 +348,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M3P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -363,7 +363,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M3P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -405,7 +405,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -420,7 +420,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -464,7 +464,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -479,7 +479,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_3M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -13.5),
@@ -521,7 +521,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_4M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -18),
@@ -536,7 +536,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_4M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -18),
@@ -580,7 +580,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_4M4P_off.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State0,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -18),
@@ -595,7 +595,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("MCB_4M4P_on.png")
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = mdlDrawInfo.Enum_DrawInfoState.State1,
-            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.ImageF, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
+            .Primitive = If(Not bmp Is Nothing, mdlDrawInfo.Enum_DrawInfoPrimitive.Image, mdlDrawInfo.Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                         New clsDrawInfoXYWHR With {
                             .X1 = If(Not bmp Is Nothing, 0, -18),

@@ -21,7 +21,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State0,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -39,7 +39,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State1,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -58,7 +58,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State2,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -148,7 +148,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State0,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -165,7 +165,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State1,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -182,7 +182,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State2,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -266,7 +266,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State0,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -283,7 +283,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.State1,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -322,7 +322,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.Always,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -368,7 +368,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.Always,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -393,7 +393,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.Always,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -419,7 +419,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.Always,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {
@@ -489,7 +489,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         obj.DrawInfo.Add(
             New clsDrawInfo With {
                 .State = Enum_DrawInfoState.Always,
-                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.ImageFile, Enum_DrawInfoPrimitive.Square),
+                .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Square),
                 .XYWHR = New List(Of clsDrawInfoXYWHR) From
                 {
                     New clsDrawInfoXYWHR With {

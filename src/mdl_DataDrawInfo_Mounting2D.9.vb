@@ -9,14 +9,14 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("DINGuide_3.png") '13.04.2025
 
         ' Every entry in this module follows this fallback pattern. With a picture, X1 and Y1 stay
-        ' 0 and the image is anchored Center_Middle. Without one, a FillRectangle of the same
+        ' 0 and the image is anchored Center_Middle. Without one, a Rectangle of the same
         ' Width and Height is shifted by minus half its size, so it is centred on the origin too.
         ' Here 138 by 16 gives X1 = -69 and Y1 = -8, covering -69..69 and -8..8. Width and Height
         ' are set in both cases, so a size change needs only the literal pairs on that line to
         ' stay in step.
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -138 / 2), .Y1 = If(bmp IsNot Nothing, 0, -16 / 2), .Width = 138, .Height = 16, .Opacity = 1}}, '13.04.2025
             .StyleColor = New clsStyleColor(),
             .StyleShape = New clsStyleShape(),
@@ -32,7 +32,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' and Y1 = -20.5.
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -9 / 2), .Y1 = If(bmp IsNot Nothing, 0, -41 / 2), .Width = 9, .Height = 41, .Opacity = 1}}, '13.04.2025
             .StyleColor = New clsStyleColor(),
             .StyleShape = New clsStyleShape(),
@@ -53,7 +53,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -68,7 +68,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' changes size when it switches state.
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -87,7 +87,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -98,7 +98,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -113,7 +113,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -124,7 +124,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -139,7 +139,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -150,7 +150,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -165,7 +165,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -176,7 +176,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -191,7 +191,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -202,7 +202,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -217,7 +217,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -228,7 +228,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State1,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -18 / 2), .Y1 = If(bmp IsNot Nothing, 0, -25 / 2), .Width = 18, .Height = 25, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -247,7 +247,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -35 / 2), .Y1 = If(bmp IsNot Nothing, 0, -33 / 2), .Width = 35, .Height = 33, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -260,7 +260,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -35 / 2), .Y1 = If(bmp IsNot Nothing, 0, -33 / 2), .Width = 35, .Height = 33, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -279,7 +279,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -292,7 +292,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' coincide.
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -310,7 +310,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -321,7 +321,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -336,7 +336,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -347,7 +347,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -362,7 +362,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -373,7 +373,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -388,7 +388,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.State0,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -399,7 +399,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
              .State = Enum_DrawInfoState.State1,
-             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+             .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
              .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15 / 2), .Y1 = If(bmp IsNot Nothing, 0, -18 / 2), .Width = 15, .Height = 18, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(),
              .StyleShape = New clsStyleShape(),
@@ -417,7 +417,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
                          .State = Enum_DrawInfoState.State0,
-                         .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+                         .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
                          .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -21 / 2), .Y1 = If(bmp IsNot Nothing, 0, -17 / 2), .Width = 21, .Height = 17, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape(),
             .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing) '13.04.2025
@@ -428,7 +428,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' Same box as the State0 entry; only the picture differs between the two states.
         obj.DrawInfo.Add(New clsDrawInfo With {
                          .State = Enum_DrawInfoState.State1,
-                         .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+                         .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
                          .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -21 / 2), .Y1 = If(bmp IsNot Nothing, 0, -17 / 2), .Width = 21, .Height = 17, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape(),
             .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing) '13.04.2025
@@ -449,7 +449,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' with X1 = -27 and Y1 = -38.
         obj.DrawInfo.Add(New clsDrawInfo With {
             .State = Enum_DrawInfoState.Always,
-            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+            .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -54 / 2), .Y1 = If(bmp IsNot Nothing, 0, -76 / 2), .Width = 54, .Height = 76, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape(),
              .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing) '13.04.2025
@@ -512,7 +512,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         obj.DrawInfo.Add(New clsDrawInfo With {
         .State = Enum_DrawInfoState.Always,
-        .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.DrawImage, Enum_DrawInfoPrimitive.FillRectangle), '13.04.2025
+        .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle), '13.04.2025
         .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -3 / 2), .Y1 = If(bmp IsNot Nothing, 0, -8 / 2), .Width = 3, .Height = 8, .Opacity = 1}}, '13.04.2025
              .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape(),
              .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing) '13.04.2025

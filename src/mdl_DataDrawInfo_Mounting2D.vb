@@ -17,7 +17,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' missing, a Rectangle of the same size is drawn instead. X1 and Y1 become minus half the
         ' size so the rectangle stays centred: 61 x 86 gives -30.5 and -43. If Width or Height
         ' changes, both fallback offsets must change with it.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -30.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -43), .Width = 61, .Height = 86, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -27,7 +27,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("EnerMet_2M_on.png")
         ' Each state checks its own load, so one state can show a picture while the other falls
         ' back to a rectangle.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -30.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -43), .Width = 61, .Height = 86, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -38,13 +38,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_EnergyMetLLLN(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("EnerMet_4M_off.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -30.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -43), .Width = 61, .Height = 86, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
 
         bmp = ToolFile_LoadDRes("EnerMet_4M_on.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -30.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -43), .Width = 61, .Height = 86, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -56,7 +56,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     Public Sub SetDrawInfo_Mounting2D_GroundingEarthArtificial(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("GroundingEarthArt.png")
         ' 30 x 74 gives the fallback offsets -15 and -37.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -37), .Width = 30, .Height = 74, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -68,7 +68,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     Public Sub SetDrawInfo_Mounting2D_GroundingEarthNatural(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("GroundingEarthNat.png")
         ' 30 x 90 gives the fallback offsets -15 and -45.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -15),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -45), .Width = 30, .Height = 90, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -80,7 +80,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     Public Sub SetDrawInfo_Mounting2D_GroundingEarthTerminal5(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("GroundingEarthTerminal5.png")
         ' 42 x 7 gives the fallback offsets -21 and -3.5.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -21),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -3.5), .Width = 42, .Height = 7, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -89,7 +89,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     Public Sub SetDrawInfo_Mounting2D_GroundingEarthTerminal10(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("GroundingEarthTerminal10.png")
         ' 67 x 7 gives the fallback offsets -33.5 and -3.5.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -33.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -3.5), .Width = 67, .Height = 7, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -98,7 +98,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     Public Sub SetDrawInfo_Mounting2D_CrossRefOut5T(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("CrossRefOut5T.png")
         ' 6 x 15 gives the fallback offsets -3 and -7.5.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -3),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -7.5), .Width = 6, .Height = 15, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -108,7 +108,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         bmp = ToolFile_LoadDRes("CrossRefInc5T.png")
         ' Same 6 x 15 box as the outgoing cross-reference, so the two stay the same size when
         ' swapped.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -3),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -7.5), .Width = 6, .Height = 15, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -120,7 +120,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevSPST(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringSPST.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -128,7 +128,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
     Public Sub SetDrawInfo_Mounting2D_WallDevDPST(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringDPDT.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -136,7 +136,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
     Public Sub SetDrawInfo_Mounting2D_WallDevSPDT(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringSPDT.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -144,7 +144,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
     Public Sub SetDrawInfo_Mounting2D_WallDevDPDT(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringDPDT.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -156,7 +156,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevPushButton(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringSPST.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -168,7 +168,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevPushButtonInterlocked(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallWiringDPDT.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -179,13 +179,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevFrontSwitch(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallSwitchFr_off.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
 
         bmp = ToolFile_LoadDRes("WallSwitchFr_on.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -196,13 +196,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevFrontSwitchIO(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallSwitchIOFr_off.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
 
         bmp = ToolFile_LoadDRes("WallSwitchIOFr_on.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -214,13 +214,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevFrontPushButton(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallPushBFr_off.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
 
         bmp = ToolFile_LoadDRes("WallPushBFr_on.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -232,7 +232,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     ''' </summary>
     Public Sub SetDrawInfo_Mounting2D_WallDevFrontPushButtonInterlocked(ByVal obj As clsObject)
         bmp = ToolFile_LoadDRes("WallDPushBFr_off.png")
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -240,13 +240,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' The State1 and State2 pictures load separately. One can fall back to a rectangle while
         ' the other still shows its picture.
         bmp = ToolFile_LoadDRes("WallDPushBFr_on1.png")     'NO
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
 
         bmp = ToolFile_LoadDRes("WallDPushBFr_on2.png")     'NC
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State2, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State2, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
@@ -264,7 +264,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
         ' 20 x 28 gives the fallback offsets -10 and -14. Every overlay line endpoint lies between
         ' x -6.5 and 6 and y 5 and 7, inside that box. If the box shrinks, the overlay coordinates
         ' must still fit inside it.
-        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.GL_Image, Enum_DrawInfoPrimitive.Rectangle),
+        obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -10),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 20, .Height = 28, .Opacity = 1}},
             .StyleColor = New clsStyleColor(), .StyleShape = New clsStyleShape, .GL_Image = If(bmp IsNot Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle), Nothing)})
