@@ -36,9 +36,9 @@ Partial Public Class clsProject
         Next
     End Sub
     ''' <summary>
-    ''' Each contact family names its coil through a fixed node field: W3 for plain contacts, W4 for
-    ''' on-delay and thermal, W5 for off-delay, W6 for on-off-delay, and W2 for power contacts. Only
-    ''' the name is compared, not the type of the coil it matches.
+    ''' A contact carries the name of its coil as its own DrawID name, the way the running
+    ''' simulation pairs them in SimuTool_State_Update_Aux_ByObj. Apart from plain contacts, whose
+    ''' counts are split by coil family, only the name is compared, not the type of the coil.
     ''' </summary>
     Private Sub SimuStart_Check_AuxWithoutCoil(ByVal level As Enum_SimuLog_Level)
         Dim oAuxGroup = From o As clsObject In Me.Objects
@@ -72,19 +72,25 @@ Partial Public Class clsProject
         For Each o_aux In oAuxGroup
             Select Case o_aux.Type
                 Case Enum_ObjType.Wiring_AuxContactNO, Enum_ObjType.Wiring_AuxContactNC, Enum_ObjType.Wiring_AuxContactChangeover
-                    ' Plain contacts may be driven by a coil named in any of W3 to W6, so all four
-                    ' references are counted.
-                    Dim countCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW3_DrawID.Name)
-                    Dim countOnDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW4_DrawID.Name)
-                    Dim countOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW5_DrawID.Name)
-                    Dim countOnOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW6_DrawID.Name)
-                    ' A sum of zero means none of the four references names a coil in the drawing.
+                    ' Plain contacts may be driven by a plain (standard, latched, intermittent),
+                    ' on-delay, off-delay or on-off-delay coil of their name, so the coils of each
+                    ' family are counted apart.
+                    Dim countCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name AndAlso
+                                                                    (x.Type = Enum_ObjType.Wiring_CoilStandard OrElse
+                                                                     x.Type = Enum_ObjType.Wiring_CoilLatchedMechanical OrElse
+                                                                     x.Type = Enum_ObjType.Wiring_CoilLatchedMagnetic1 OrElse
+                                                                     x.Type = Enum_ObjType.Wiring_CoilLatchedMagnetic2 OrElse
+                                                                     x.Type = Enum_ObjType.Wiring_CoilIntermittent))
+                    Dim countOnDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name AndAlso x.Type = Enum_ObjType.Wiring_CoilOnDelay)
+                    Dim countOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name AndAlso x.Type = Enum_ObjType.Wiring_CoilOffDelay)
+                    Dim countOnOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name AndAlso x.Type = Enum_ObjType.Wiring_CoilOnOffDelay)
+                    ' A sum of zero means no coil of these families has the contact's name.
                     If (countCoil + countOnDelayCoil + countOffDelayCoil + countOnOffDelayCoil) = 0 Then
                         SimuLog_AddMessage(level, "Auxiliary contact '" & o_aux.DrawID.Name & "' has no controlling coil.")
                     Else
-                        ' This counts filled slots, not matches. For example, {1,1,0,0} gives 2
+                        ' This counts families, not matches. For example, {1,1,0,0} gives 2
                         ' and logs a message, while {2,0,0,0} gives 1 and logs nothing. A name
-                        ' repeated within one slot is left to the unique-name check.
+                        ' repeated within one family is left to the unique-name check.
                         Dim aryCount = {countCoil, countOnDelayCoil, countOffDelayCoil, countOnOffDelayCoil}
                         If aryCount.Count(Function(c) c > 0) >= 2 Then
                             SimuLog_AddMessage(level, "Auxiliary contact '" & o_aux.DrawID.Name & "' has more than one controlling coil.")
@@ -92,35 +98,33 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_AuxContactNOOnDelay, Enum_ObjType.Wiring_AuxContactNCOnDelay, Enum_ObjType.Wiring_AuxContactChangeoverOnDelay
-                    Dim countOnDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW4_DrawID.Name)
+                    Dim countOnDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name)
                     If countOnDelayCoil = 0 Then
                         SimuLog_AddMessage(level, "On-delay auxiliary contact '" & o_aux.DrawID.Name & "' has no controlling coil.")
                     End If
 
                 Case Enum_ObjType.Wiring_AuxContactNOOffDelay, Enum_ObjType.Wiring_AuxContactNCOffDelay, Enum_ObjType.Wiring_AuxContactChangeoverOffDelay
-                    Dim countOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW5_DrawID.Name)
+                    Dim countOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name)
                     If countOffDelayCoil = 0 Then
                         SimuLog_AddMessage(level, "Off-delay auxiliary contact '" & o_aux.DrawID.Name & "' has no controlling coil.")
                     End If
 
                 Case Enum_ObjType.Wiring_AuxContactNOOnOffDelay, Enum_ObjType.Wiring_AuxContactNCOnOffDelay, Enum_ObjType.Wiring_AuxContactChangeoverOnOffDelay
-                    Dim countOnOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW6_DrawID.Name)
+                    Dim countOnOffDelayCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name)
                     If countOnOffDelayCoil = 0 Then
                         SimuLog_AddMessage(level, "On–Off-delay auxiliary contact '" & o_aux.DrawID.Name & "' has no controlling coil.")
                     End If
 
                 Case Enum_ObjType.Wiring_AuxContactNOThermal, Enum_ObjType.Wiring_AuxContactNCThermal
-                    ' Thermal contacts use the same W4 field as on-delay contacts. Any object in
-                    ' the coil group with that name satisfies the check.
-                    Dim countOverloadRelay As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW4_DrawID.Name)
+                    ' Any object in the coil group with the contact's name satisfies the check.
+                    Dim countOverloadRelay As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name)
                     If countOverloadRelay = 0 Then
                         SimuLog_AddMessage(level, "Thermal overload auxiliary contact '" & o_aux.DrawID.Name & "' has no associated thermal overload relay.")
                     End If
 
                 Case Enum_ObjType.Wiring_PowerContact2P, Enum_ObjType.Wiring_PowerContact3P, Enum_ObjType.Wiring_PowerContact4P
-                    ' Power contacts reference their coil through W2, unlike every auxiliary
-                    ' contact.
-                    Dim countCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.GetNodeW2_DrawID.Name)
+                    ' Power contacts carry their coil's name like the auxiliary contacts.
+                    Dim countCoil As Integer = oCoilGroup.Count(Function(x) x.DrawID.Name = o_aux.DrawID.Name)
                     If countCoil = 0 Then
                         SimuLog_AddMessage(level, "Power contact '" & o_aux.DrawID.Name & "' has no controlling coil.")
                     End If
@@ -129,8 +133,8 @@ Partial Public Class clsProject
     End Sub
     ''' <summary>
     ''' This is the reverse of the contact check. Each coil needs at least one contact of its own
-    ''' family pointing back to it through the same node field. Wiring_CoilIntermittent has no case
-    ''' below, so it is never reported.
+    ''' family carrying its name. Wiring_CoilIntermittent has no case below, so it is never
+    ''' reported.
     ''' </summary>
     Private Sub SimuStart_Check_CoilWithoutAux(ByVal level As Enum_SimuLog_Level)
         Dim oAuxGroup = From o As clsObject In Me.Objects
@@ -164,13 +168,13 @@ Partial Public Class clsProject
         For Each o_coil In oCoilGroup
             Select Case o_coil.Type
                 Case Enum_ObjType.Wiring_CoilStandard
-                    ' A standard coil is satisfied by either a plain auxiliary contact on W3 or a
-                    ' power contact on W2.
-                    If oAuxGroup.Count(Function(x) (x.GetNodeW3_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    ' A standard coil is satisfied by either a plain auxiliary contact or a power
+                    ' contact with its name.
+                    If oAuxGroup.Count(Function(x) (x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                     (x.Type = Enum_ObjType.Wiring_AuxContactNO OrElse
                                                      x.Type = Enum_ObjType.Wiring_AuxContactNC OrElse
                                                      x.Type = Enum_ObjType.Wiring_AuxContactChangeover)) OrElse
-                                                   (x.GetNodeW2_DrawID.Name = o_coil.DrawID.Name AndAlso
+                                                   (x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                     (x.Type = Enum_ObjType.Wiring_PowerContact2P OrElse
                                                      x.Type = Enum_ObjType.Wiring_PowerContact3P OrElse
                                                      x.Type = Enum_ObjType.Wiring_PowerContact4P))) = 0 Then
@@ -178,9 +182,9 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_CoilLatchedMechanical, Enum_ObjType.Wiring_CoilLatchedMagnetic1, Enum_ObjType.Wiring_CoilLatchedMagnetic2
-                    ' Latched coils count only plain auxiliary contacts on W3. A power contact
-                    ' naming them through W2 does not satisfy this check.
-                    If oAuxGroup.Count(Function(x) x.GetNodeW3_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    ' Latched coils count only plain auxiliary contacts. A power contact with
+                    ' their name does not satisfy this check.
+                    If oAuxGroup.Count(Function(x) x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                    (x.Type = Enum_ObjType.Wiring_AuxContactNO OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactNC OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactChangeover)) = 0 Then
@@ -188,7 +192,7 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_CoilOnDelay
-                    If oAuxGroup.Count(Function(x) x.GetNodeW4_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    If oAuxGroup.Count(Function(x) x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                    (x.Type = Enum_ObjType.Wiring_AuxContactNOOnDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactNCOnDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactChangeoverOnDelay)) = 0 Then
@@ -196,7 +200,7 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_CoilOffDelay
-                    If oAuxGroup.Count(Function(x) x.GetNodeW5_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    If oAuxGroup.Count(Function(x) x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                    (x.Type = Enum_ObjType.Wiring_AuxContactNOOffDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactNCOffDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactChangeoverOffDelay)) = 0 Then
@@ -204,7 +208,7 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_CoilOnOffDelay
-                    If oAuxGroup.Count(Function(x) x.GetNodeW6_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    If oAuxGroup.Count(Function(x) x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                    (x.Type = Enum_ObjType.Wiring_AuxContactNOOnOffDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactNCOnOffDelay OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactChangeoverOnOffDelay)) = 0 Then
@@ -212,7 +216,7 @@ Partial Public Class clsProject
                     End If
 
                 Case Enum_ObjType.Wiring_ProtectionThermalRelay3P
-                    If oAuxGroup.Count(Function(x) x.GetNodeW4_DrawID.Name = o_coil.DrawID.Name AndAlso
+                    If oAuxGroup.Count(Function(x) x.DrawID.Name = o_coil.DrawID.Name AndAlso
                                                    (x.Type = Enum_ObjType.Wiring_AuxContactNOThermal OrElse
                                                     x.Type = Enum_ObjType.Wiring_AuxContactNCThermal)) = 0 Then
                         SimuLog_AddMessage(level, "Thermal overload relay '" & o_coil.DrawID.Name & "' has no auxiliary contacts.")

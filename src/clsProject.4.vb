@@ -99,13 +99,13 @@ Partial Public Class clsProject
                  Enum_ObjType.Mounting_WallDevSocket1016A_L, Enum_ObjType.Mounting_WallDevSocketSchuko_F,
                  Enum_ObjType.Mounting2D_WallDevSocket1016A_L, Enum_ObjType.Mounting2D_WallDevSocketSchuko_F
                 ' The earth node checked is 3, 4 or 7, depending on the type.
-                If SimuTool_GetNodePowerType(obj, 3) = Enum_DrawNode_PowerType.None Then valid = False
+                If SimuTool_GetNodePowerType(obj, 3) = Enum_DrawNode_PowerType.TBD Then valid = False
             Case Enum_ObjType.Wiring_ActuatorMAT3T
-                If SimuTool_GetNodePowerType(obj, 4) = Enum_DrawNode_PowerType.None Then valid = False
+                If SimuTool_GetNodePowerType(obj, 4) = Enum_DrawNode_PowerType.TBD Then valid = False
             Case Enum_ObjType.Wiring_ActuatorMAT6T,
                  Enum_ObjType.Mounting_ActuatorMAT6T,
                  Enum_ObjType.Mounting2D_ActuatorMAT6T
-                If SimuTool_GetNodePowerType(obj, 7) = Enum_DrawNode_PowerType.None Then valid = False
+                If SimuTool_GetNodePowerType(obj, 7) = Enum_DrawNode_PowerType.TBD Then valid = False
         End Select
 
         If valid = False Then
@@ -121,7 +121,7 @@ Partial Public Class clsProject
             Case Enum_ObjType.Wiring_ConnectionEleOutlet,
                  Enum_ObjType.Mounting_WallDevSocket1016A_L, Enum_ObjType.Mounting_WallDevSocketSchuko_F,
                  Enum_ObjType.Mounting2D_WallDevSocket1016A_L, Enum_ObjType.Mounting2D_WallDevSocketSchuko_F
-                ' Any type other than protective earth fails, None included, so a disconnected
+                ' Any type other than protective earth fails, TBD included, so a disconnected
                 ' earth node also counts as invalid here.
                 If IsProtectiveEarth(SimuTool_GetNodePowerType(obj, 3)) = False Then valid = False
             Case Enum_ObjType.Wiring_ActuatorMAT3T
@@ -143,8 +143,8 @@ Partial Public Class clsProject
     Private Function Simu_Check_SetResetSimultaneously(obj As clsObject) As Boolean
         Dim set_reset As Boolean = False
         Select Case obj.Type
-            Case Enum_ObjType.Wiring_RSTypeRelRT2, Enum_ObjType.Wiring_RSTypeRelRT3,
-                 Enum_ObjType.Mounting_RSTypeRelRT2, Enum_ObjType.Mounting_RSTypeRelRT3
+            Case Enum_ObjType.Wiring_CoilLatchedMagnetic1, Enum_ObjType.Wiring_CoilLatchedMagnetic2,
+                 Enum_ObjType.Mounting_DINDevRelayPlug1ChangeLatch, Enum_ObjType.Mounting_DINDevRelayPlug2ChangeLatch
                 ' Nodes 1 and 2 both valid for activation against node 3 at the same time means
                 ' both coils are energized together.
                 If SimuTool_NodePower_ValidForActivationMono(obj, 1, 3) AndAlso

@@ -215,6 +215,16 @@ Partial Public Class clsProject
 
     End Sub
 
+    ''' <summary>
+    ''' True when obj is a supply system named like source, source itself included. A supply drawn
+    ''' as several symbols under one name (for example separate L, N and PE) so gets one group.
+    ''' </summary>
+    Private Function SearchFromSimuSource(source As clsObject, obj As clsObject) As Boolean
+        Return (SimuTool_ObjSimuCategory(obj) = Enum_ObjSimuCategory.SupplySystemMFase OrElse
+                SimuTool_ObjSimuCategory(obj) = Enum_ObjSimuCategory.SupplySystemTFase) AndAlso
+               obj.DrawID.Name = source.DrawID.Name
+    End Function
+
     Private Sub Simu_NodePower_Reset()
 
 

@@ -3,9 +3,9 @@ Imports System.Net.NetworkInformation
 Partial Public Class clsProject
 
     Private Sub SimuTool_NodePower_Update(node_link As Integer, obj As clsObject, ID As Integer)
-        ' Unlinked nodes are never spread to, because every NoLink node would otherwise match
-        ' every other one.
-        If node_link = mdlDrawNode.Enum_DrawNode_Power_LinkType.NoLink Then Exit Sub
+        ' Unlinked nodes are never spread to, because every node with Link 0 would otherwise
+        ' match every other one.
+        If node_link = 0 Then Exit Sub
 
         Dim donor_node = SimuTool_GetNode_PowerTypeNotTBD(obj, ID)
         ' Nothing means no usable donor node on this object, and the call then changes nothing.
@@ -20,16 +20,15 @@ Partial Public Class clsProject
             donor_sequence = obj.DrawNode.First(Function(n) n.ID = 3).PowerSimuGroup
         End If
 
-        ' Only switchgear devices are visited. Nodes on other objects sharing the link keep their
-        ' group.
-        For Each obj_x In Objects.Where(Function(o) mdlPublicTool.IsSwitchGearDevice(o.Type))
+        ' Only schematic and mounting objects are visited; they are the ones that carry nodes.
+        For Each obj_x In Objects.Where(Function(o) o.IsSchematic OrElse o.IsMounting)
 
-            For Each n In obj_x.DrawNode.Where(Function(n1) n1.PowerLink = node_link)
+            For Each n In obj_x.DrawNode.Where(Function(n1) n1.Link = node_link)
 
                 ' A node with no group yet takes over the donor's group and power type. The nodes
                 ' changed here keep that group in later calls, so the first donor to reach a node
                 ' decides its group.
-                If n.PowerSimuGroup = mdlDrawNode.Enum_DrawNode_PowerSequence.Undefined Then
+                If n.PowerSimuGroup = 0 Then
                     n.PowerSimuGroup = donor_sequence
                     n.PowerSimuType = donor_node.PowerSimuType
                 ElseIf n.PowerSimuGroup = donor_sequence Then
@@ -59,7 +58,7 @@ Partial Public Class clsProject
     Private Function SimuTool_NodePower_TrafoMono_CanTransfer(obj As clsObject) As Boolean
         ' True only when nodes 1 and 2 pass the activation check and both output nodes 3 and 4
         ' still have no power type.
-        If SimuTool_NodePower_ValidForActivationMono(obj, 1, 2) AndAlso (SimuTool_GetNodePowerType(obj, 3) = mdlDrawNode.Enum_DrawNode_PowerType.Undefined) AndAlso (SimuTool_GetNodePowerType(obj, 4) = mdlDrawNode.Enum_DrawNode_PowerType.Undefined) Then
+        If SimuTool_NodePower_ValidForActivationMono(obj, 1, 2) AndAlso (SimuTool_GetNodePowerType(obj, 3) = mdlDrawNode.Enum_DrawNode_PowerType.TBD) AndAlso (SimuTool_GetNodePowerType(obj, 4) = mdlDrawNode.Enum_DrawNode_PowerType.TBD) Then
             Return True
         End If
         Return False
@@ -97,12 +96,12 @@ Partial Public Class clsProject
     End Function
 
     ''' <summary>
-    ''' Returns 0 when no switchgear node has this power type.
+    ''' Returns 0 when no schematic or mounting node has this power type.
     ''' </summary>
     Private Function SimuTool_NodePower_Count(node_powertype As mdlDrawNode.Enum_DrawNode_PowerType) As Integer
 
         Dim count As Integer = 0
-        For Each obj In Objects.Where(Function(o) mdlPublicTool.IsSwitchGearDevice(o.Type))
+        For Each obj In Objects.Where(Function(o) o.IsSchematic OrElse o.IsMounting)
             For Each n In obj.DrawNode.Where(Function(n1) n1.PowerSimuType = node_powertype)
                 count += 1
             Next

@@ -58,7 +58,9 @@ Partial Public Class clsProject
                     Else
                         obj_def_draw_info_state = mdlDrawInfo.Enum_DrawInfoState.State0
                     End If
-                        For Each obj2 In Objects.Where(Function(o As clsObject) (o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevSwitchOne Or o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevSwitchDouble Or o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevSwitchBistableNC Or o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevSwitchBistableNO Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevSwitchOne Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevSwitchDouble Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevSwitchBistableNC Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevSwitchBistableNO))
+                    ' The front plates have no terminals of their own; they show the socket's state
+                    ' (State1 powered).
+                        For Each obj2 In Objects.Where(Function(o As clsObject) (o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevFrontSocket1016A_L Or o.Type = mdl_Object.Enum_ObjType.Mounting_WallDevFrontSocketSchuko_F Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevFrontSocket1016A_L Or o.Type = mdl_Object.Enum_ObjType.Mounting2D_WallDevFrontSocketSchuko_F))
                             obj2.DrawInfoState = obj_def_draw_info_state
 
                         Next

@@ -296,6 +296,20 @@ Partial Public Class clsProject
             End If
         End If
     End Sub
+    ''' <summary>
+    ''' True when obj has the type and the DrawID name of the clicked object, so every symbol of
+    ''' one device gets the click. The type is compared first, so objects without DrawID are never
+    ''' read.
+    ''' </summary>
+    Private Function ExistObj_MouseDown_RunningLeft(draw_id As clsDrawID, type As Enum_ObjType, obj As clsObject) As Boolean
+        Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
+    End Function
+    Private Function ExistObj_MouseDown_RunningRight(draw_id As clsDrawID, type As Enum_ObjType, obj As clsObject) As Boolean
+        Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
+    End Function
+    Private Function ExistObj_MouseUp_RunningLeft(draw_id As clsDrawID, type As Enum_ObjType, obj As clsObject) As Boolean
+        Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
+    End Function
     Private Sub MouseMove_NotRunning()
         If NewObject IsNot Nothing Then
             If NewObject.IsShape OrElse

@@ -47,12 +47,12 @@ Partial Public Class clsProject
             ' changed.
             mOldCount = SimuTool_NodePower_Count(Enum_DrawNode_PowerType.TBD)
             'Set Power by In
-            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.inPower AndAlso n.Link <> 0))
+            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
                 ' For the two-way pairs below, whichever end is powered feeds the other end, so a
                 ' pair behaves the same whichever side the supply comes from. If an update marks a
-                ' later node of this same object as inPower, the lazy Where still visits that node
+                ' later node of this same object as powered, the lazy Where still visits that node
                 ' in this pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.inPower AndAlso n.Link <> 0)
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' Types not listed in this Select pass nothing between their own nodes in this
                     ' stage. The "by out" stage below still visits them.
                     Select Case mObj.Type
@@ -1153,17 +1153,17 @@ Partial Public Class clsProject
             Next
 
             'Set Power by out
-            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.inPower AndAlso n.Link <> 0))
+            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
                 ' This stage runs after the state-based stage and, unlike it, includes power-line
                 ' objects. For each powered, linked node mNode, every powered, linked node of the
                 ' same object is visited, mNode itself included. Both filters are evaluated
-                ' lazily, so a node that an update turns inPower can still be reached later in
+                ' lazily, so a node that an update powers can still be reached later in
                 ' this same pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.inPower AndAlso n.Link <> 0)
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' ln starts as the outer node; its group and type are written on every inner
                     ' step.
                     Dim ln = mNode
-                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.inPower AndAlso n.Link <> 0)
+                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                         ' Before each update, ln takes nNode's group and type. When the inner loop
                         ' finishes, the group left on ln is the one from the last node visited.
                         ' Example: an object with three powered, linked nodes A, B and C runs the
