@@ -254,6 +254,7 @@ Partial Class frm_main_project_sheet_titleblock_edit
         Me.Controls.Add(Me.cmb_sheets)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frm_main_project_sheet_titleblock_edit"
