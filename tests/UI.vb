@@ -18,15 +18,18 @@ Public Module UI
 
     Private Sub Start()
         Dim about = Answer(Function(f) TypeOf f Is frm_main_info_about, Sub(f) f.Close())
-        Dim t As New Thread(Sub()
-                                AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
-                                ValleTro.My.MyApplication.Main(New String() {})
-                            End Sub)
+        Dim t As New Thread(Sub() ValleTro.My.MyApplication.Main(New String() {}))
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         Assert.True(about.Wait(60000), "the About box never opened")
         _main = FindForm(Function(f) TypeOf f Is frm_main)
+        _main.Invoke(Sub() AddHandler ValleTro.My.MyProject.Application.UnhandledException,
+                         Sub(s, e)
+                             Errors.Add(e.Exception)
+                             e.ExitApplication = False
+                         End Sub)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() _main.Invoke(Sub() Application.ExitThread())
     End Sub
 
     Private Function FindForm(match As Func(Of Form, Boolean)) As Form
