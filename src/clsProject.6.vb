@@ -128,7 +128,7 @@ Partial Public Class clsProject
     ''' </summary>
     Private Sub SimuTool_State_Update_Aux_ByObj(obj As clsObject)
 
-        For Each obj_x In Objects.Where(Function(o) o.DrawID.Name = obj.DrawID.Name)
+        For Each obj_x In Objects.Where(Function(o) o.DrawID?.Name = obj.DrawID.Name)
 
             Select Case True
                 Case obj.Type = mdl_Object.Enum_ObjType.Wiring_CoilStandard AndAlso (obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactNO OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactNC OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactChangeover OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact2P OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact3P OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact4P)

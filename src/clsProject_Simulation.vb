@@ -11,9 +11,9 @@ Partial Public Class clsProject
     ''' Spreads power across the drawing until it settles. First, contactors that have a connected
     ''' object get their pole outputs 2, 4 and 6 reset. Then each pass does two things: it moves
     ''' power through switching devices according to their DrawInfoState, and after that it moves
-    ''' power between the powered nodes of every object. Power that reaches an object already
-    ''' visited in the current pass is only passed on in the next pass, which is why the stages
-    ''' repeat until the TBD count stops changing.
+    ''' power between the nodes of one terminal (same ID) of every object. Power that reaches an
+    ''' object already visited in the current pass is only passed on in the next pass, which is why
+    ''' the stages repeat until the TBD count stops changing.
     ''' </summary>
     Private Sub Simu_NodePower_Set_ByInOut()
         'Reset
@@ -47,12 +47,12 @@ Partial Public Class clsProject
             ' changed.
             mOldCount = SimuTool_NodePower_Count(Enum_DrawNode_PowerType.TBD)
             'Set Power by In
-            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
-                ' For the two-way pairs below, whichever end is powered feeds the other end, so a
-                ' pair behaves the same whichever side the supply comes from. If an update marks a
-                ' later node of this same object as powered, the lazy Where still visits that node
+            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
+                ' Only unpowered, linked nodes are visited; each takes power from the other end of
+                ' its pair, so a pair behaves the same whichever side the supply comes from. If an
+                ' update powers a later node of this same object, the lazy Where skips that node
                 ' in this pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' Types not listed in this Select pass nothing between their own nodes in this
                     ' stage. The "by out" stage below still visits them.
                     Select Case mObj.Type
@@ -1153,27 +1153,23 @@ Partial Public Class clsProject
             Next
 
             'Set Power by out
-            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
+            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
                 ' This stage runs after the state-based stage and, unlike it, includes power-line
-                ' objects. For each powered, linked node mNode, every powered, linked node of the
-                ' same object is visited, mNode itself included. Both filters are evaluated
-                ' lazily, so a node that an update powers can still be reached later in
-                ' this same pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                ' objects. For each unpowered, linked node mNode, every powered, linked node of the
+                ' same object with the same ID (the same terminal, drawn as several nodes) is
+                ' visited. Both filters are evaluated lazily, so a node that an update powers is
+                ' skipped later in this same pass.
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' ln starts as the outer node; its group and type are written on every inner
                     ' step.
                     Dim ln = mNode
-                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
-                        ' Before each update, ln takes nNode's group and type. When the inner loop
-                        ' finishes, the group left on ln is the one from the last node visited.
-                        ' Example: an object with three powered, linked nodes A, B and C runs the
-                        ' inner loop 3 times for each of them, which gives 9 updates for that
-                        ' object in one pass.
+                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.ID = mNode.ID AndAlso n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                        ' Before each update, ln takes nNode's group and type, so the terminal's
+                        ' power reaches the outer node.
                         ln.PowerSimuGroup = nNode.PowerSimuGroup
                         ln.PowerSimuType = nNode.PowerSimuType
                         ' The link passed is always ln.Link, and the inner loop never assigns it.
-                        ' Every powered node of the object is therefore updated from the outer
-                        ' node's link, including the outer node itself when nNode is mNode.
+                        ' The outer node's link is therefore updated from the terminal's power.
                         SimuTool_NodePower_Update(ln.Link, mObj, nNode.ID)
                     Next
                 Next
