@@ -49,7 +49,7 @@ Partial Public Class clsProject
         End If
 
         If valid = False Then
-            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Component '" & obj.DrawID.Name & "' is supplied by multiple power sources.")
+            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Component '" & obj.DrawID?.Name & "' is supplied by multiple power sources.")
             Return True
         Else
             Return False
@@ -67,7 +67,7 @@ Partial Public Class clsProject
         OrElse (IsNeutral(power_type1) AndAlso IsPhase(power_type2)) _
         OrElse (IsPhase(power_type1) AndAlso IsPhase(power_type2) AndAlso power_type1 <> power_type2) Then
 
-            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Short circuit detected on '" & obj.DrawID.Name & "'.")
+            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Short circuit detected on '" & obj.DrawID?.Name & "'.")
             Return True
         Else
             Return False
@@ -81,7 +81,7 @@ Partial Public Class clsProject
         ' Only phase against protective earth counts; neutral against earth is not reported here.
         If (IsPhase(power_type1) AndAlso IsProtectiveEarth(power_type2)) _
         OrElse (IsProtectiveEarth(power_type1) AndAlso IsPhase(power_type2)) Then
-            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Ground fault detected on '" & obj.DrawID.Name & "'.")
+            SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Ground fault detected on '" & obj.DrawID?.Name & "'.")
             Return True
         Else
             Return False

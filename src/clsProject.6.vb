@@ -46,7 +46,7 @@ Partial Public Class clsProject
                     ' The error is logged unless both the node's owner and the donor's owner are
                     ' ground systems. Ground-to-ground links are allowed.
                     If SimuTool_ObjSimuCategory(obj_x1) <> Enum_ObjSimuCategory.GroundSystem OrElse SimuTool_ObjSimuCategory(obj_x2) <> Enum_ObjSimuCategory.GroundSystem Then
-                        SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Direct connection detected between power sources '" & obj_x1.DrawID.Name & "' and '" & obj_x2.DrawID.Name & "'.")
+                        SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Direct connection detected between power sources '" & obj_x1.DrawID?.Name & "' and '" & obj_x2.DrawID?.Name & "'.")
                     End If
                 End If
 

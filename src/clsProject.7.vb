@@ -446,12 +446,12 @@ Partial Public Class clsProject
             For Each tmpStr As String In From tmp1 As String In Rels Where tmp1 <> obj.DrawID.Name
                 ' Objects of any type are matched by name, so an object of another type that
                 ' shares a listed name also counts.
-                Dim tmpCount As Integer = (From tmp2 As clsObject In Me.Objects.AsEnumerable Where tmp2.DrawID.Name = tmpStr).Count
+                Dim tmpCount As Integer = (From tmp2 As clsObject In Me.Objects.AsEnumerable Where tmp2.DrawID?.Name = tmpStr).Count
                 If tmpCount > 0 Then
                     RelCount += tmpCount
                     ' Only the last match is kept; the count below decides whether it is the only
                     ' one.
-                    RelObj = (From tmp2 As clsObject In Me.Objects Where tmp2.DrawID.Name = tmpStr).FirstOrDefault
+                    RelObj = (From tmp2 As clsObject In Me.Objects Where tmp2.DrawID?.Name = tmpStr).FirstOrDefault
                 End If
             Next
             If RelCount = 1 Then

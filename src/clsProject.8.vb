@@ -101,8 +101,9 @@ Partial Public Class clsProject
 
             Dim dn As clsDrawNode
             If ID3_power_type = mdlDrawNode.Enum_DrawNode_PowerType.TBD Then
-                ' With TBD, the third node may carry any type but must share node 1's power group.
-                dn = obj.DrawNode.FirstOrDefault(Function(d) d.ID = ID3 AndAlso d.PowerSimuGroup = node1_power_group)
+                ' With TBD, the third node must not share node 1's power group, so a latched coil
+                ' takes a set (or reset) pulse only while the other input is off.
+                dn = obj.DrawNode.FirstOrDefault(Function(d) d.ID = ID3 AndAlso d.PowerSimuGroup <> node1_power_group)
             ElseIf ID3_power_type = mdlDrawNode.Enum_DrawNode_PowerType.PE Then
                 ' A PE terminal must have a PE-typed node with this ID. If that node's group has
                 ' no grounding-system object, the terminal is accepted only when node ID3 lies in
