@@ -35,35 +35,36 @@ Partial Public Class clsProject
             If obj.Type = Enum_ObjType.Wiring_PowerLineOutgoing1T OrElse
                obj.Type = Enum_ObjType.Mounting_PowerLineOutgoing1T Then
 
-                ' obj_targets is a deferred query, so it is evaluated again for every node_from,
-                ' and each object's category is recomputed each time.
-                obj_targets = Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) = Enum_ObjSimuCategory.SupplySystemTFase)
+                ' obj_targets is a deferred query, so it is evaluated again for every node_from.
+                ' The targets are the incoming cross-references of the same terminal count and
+                ' name.
+                obj_targets = Objects.Where(Function(o) (o.Type = Enum_ObjType.Wiring_PowerLineIncoming1T OrElse o.Type = Enum_ObjType.Mounting_PowerLineIncoming1T) AndAlso o.DrawID.Name = obj.DrawID.Name)
 
 
             ElseIf obj.Type = Enum_ObjType.Wiring_PowerLineOutgoing2T OrElse
                    obj.Type = Enum_ObjType.Mounting_PowerLineOutgoing2T Then
 
 
-                obj_targets = Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) = Enum_ObjSimuCategory.SupplySystemTFase)
+                obj_targets = Objects.Where(Function(o) (o.Type = Enum_ObjType.Wiring_PowerLineIncoming2T OrElse o.Type = Enum_ObjType.Mounting_PowerLineIncoming2T) AndAlso o.DrawID.Name = obj.DrawID.Name)
 
 
             ElseIf obj.Type = Enum_ObjType.Wiring_PowerLineOutgoing3T OrElse
                     obj.Type = Enum_ObjType.Mounting_PowerLineOutgoing3T Then
 
 
-                obj_targets = Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) = Enum_ObjSimuCategory.SupplySystemTFase)
+                obj_targets = Objects.Where(Function(o) (o.Type = Enum_ObjType.Wiring_PowerLineIncoming3T OrElse o.Type = Enum_ObjType.Mounting_PowerLineIncoming3T) AndAlso o.DrawID.Name = obj.DrawID.Name)
 
 
             ElseIf obj.Type = Enum_ObjType.Wiring_PowerLineOutgoing4T OrElse
                    obj.Type = Enum_ObjType.Mounting_PowerLineOutgoing4T Then
 
 
-                obj_targets = Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) = Enum_ObjSimuCategory.SupplySystemTFase)
+                obj_targets = Objects.Where(Function(o) (o.Type = Enum_ObjType.Wiring_PowerLineIncoming4T OrElse o.Type = Enum_ObjType.Mounting_PowerLineIncoming4T) AndAlso o.DrawID.Name = obj.DrawID.Name)
 
 
             Else
 
-                obj_targets = Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) = Enum_ObjSimuCategory.SupplySystemTFase)
+                obj_targets = Objects.Where(Function(o) (o.Type = Enum_ObjType.Wiring_PowerLineIncoming5T OrElse o.Type = Enum_ObjType.Mounting_PowerLineIncoming5T OrElse o.Type = Enum_ObjType.Mounting2D_CrossRefInc5T) AndAlso o.DrawID.Name = obj.DrawID.Name)
 
 
             End If

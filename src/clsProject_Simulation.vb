@@ -57,17 +57,17 @@ Partial Public Class clsProject
                     ' stage. The "by out" stage below still visits them.
                     Select Case mObj.Type
                         Case mdl_Object.Enum_ObjType.Wiring_EConvTrafoMono, mdl_Object.Enum_ObjType.Mounting_DINDevTrafoMono4M, mdl_Object.Enum_ObjType.Mounting2D_DINDevTrafoMonoACAC4M
-                            ' When CanTransfer is True, node 1 is updated from the link of node 3
-                            ' and node 2 from the link of node 4. Nothing flows from 1 or 2
-                            ' towards 3 or 4 in this case. When it is False there is no Exit For,
-                            ' so the remaining powered nodes are checked again and get the same
+                            ' When CanTransfer is True, node 1 feeds the link of node 3 and node
+                            ' 2 the link of node 4. Nothing flows from 3 or 4 back towards 1 or
+                            ' 2 in this case. When it is False there is no Exit For, so the
+                            ' remaining unpowered nodes are checked again and get the same
                             ' result.
                             If SimuTool_NodePower_TrafoMono_CanTransfer(mObj) Then
                                 SimuTool_NodePower_Update(SimuTool_GetNodeLink(mObj, 3), mObj, 1)
                                 SimuTool_NodePower_Update(SimuTool_GetNodeLink(mObj, 4), mObj, 2)
                                 ' Leaving the node loop here means the two updates run only once
-                                ' per object per pass, whichever input node happened to be
-                                ' powered.
+                                ' per object per pass, whichever unpowered node was visited
+                                ' first.
                                 Exit For
                             End If
 
@@ -163,9 +163,9 @@ Partial Public Class clsProject
                                 End If
                             End If
 
-                        ' Power flows in one direction only. In State1, node 1 feeds node 3 and
-                        ' node 2 feeds node 4. Power found on node 3 or 4 is never passed back to
-                        ' node 1 or 2 in this stage.
+                        ' Power flows in one direction only. In State1, node 3 feeds node 1 and
+                        ' node 4 feeds node 2. Power found on node 1 or 2 is never passed back to
+                        ' node 3 or 4 in this stage.
                         Case mdl_Object.Enum_ObjType.Mounting_EnergyMetLN, mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLN
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 Then
                                 If mNode.ID = 1 Then
@@ -317,7 +317,7 @@ Partial Public Class clsProject
                             End If
 
                         ' Power flows in one direction only, like the single-phase meter. In
-                        ' State1, nodes 1 to 4 feed nodes 5 to 8 in order. Power on nodes 5 to 8
+                        ' State1, nodes 5 to 8 feed nodes 1 to 4 in order. Power on nodes 1 to 4
                         ' is not passed back.
                         Case mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN, mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLLLN
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 Then
@@ -560,8 +560,8 @@ Partial Public Class clsProject
                             End If
 
                         Case mdl_Object.Enum_ObjType.Mounting_WallDevRelay1P2St1, mdl_Object.Enum_ObjType.Mounting2D_WallDevRelay1P2St1
-                            ' Power flows in one direction only, from node 1 to node 2, in State1
-                            ' or State2. Power on node 2 does not return to node 1 here.
+                            ' Power flows in one direction only, from node 2 to node 1, in State1
+                            ' or State2. Power on node 1 does not return to node 2 here.
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 OrElse mObj.DrawInfoState = Enum_DrawInfoState.State2 Then
                                 If mNode.ID = 1 Then
                                     SimuTool_NodePower_Update(mNode.Link, mObj, 2)
@@ -580,9 +580,9 @@ Partial Public Class clsProject
                             End If
 
                         Case mdl_Object.Enum_ObjType.Mounting_WallDevRelay2P4St1, mdl_Object.Enum_ObjType.Mounting2D_WallDevRelay2P4St1
-                            ' Every path runs one way into node 3. In States 1 and 2 it is fed
-                            ' from both 1 and 2. In States 3 and 4 it is fed from 1 only, and in
-                            ' States 5 and 6 from 2 only. State0 feeds nothing.
+                            ' Every path runs one way out of node 3. In States 1 and 2 it feeds
+                            ' both 1 and 2. In States 3 and 4 it feeds 1 only, and in States 5
+                            ' and 6 2 only. State0 feeds nothing.
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 OrElse mObj.DrawInfoState = Enum_DrawInfoState.State2 Then
                                 If mNode.ID = 1 Then
                                     SimuTool_NodePower_Update(mNode.Link, mObj, 3)
@@ -826,17 +826,18 @@ Partial Public Class clsProject
                                     ' though the contactor itself is in State1.
                                     If mThObj.DrawInfoState = Enum_DrawInfoState.State0 Then
                                         If mNode.ID = 1 Then
-                                            ' Odd nodes feed the connected object instead of the
-                                            ' contactor's own outputs. Node 1 updates its node 1,
-                                            ' node 3 its node 2, and node 5 its node 3, each using
-                                            ' the contactor node's own link.
+                                            ' Unpowered odd nodes take power from the connected
+                                            ' object instead of the contactor's own outputs. Node 1
+                                            ' is fed by its node 1, node 3 by its node 2, and node
+                                            ' 5 by its node 3, each on the contactor node's own
+                                            ' link.
                                             SimuTool_NodePower_Update(mNode.Link, mThObj, 1)
                                         ElseIf mNode.ID = 2 Then
-                                            ' Even nodes feed back into the contactor. Power on
-                                            ' node 2, 4 or 6 updates node 1, 3 or 5. The link used
-                                            ' is taken from node 1, 2 or 3 of the connected
-                                            ' object, not from the even node's own link, which was
-                                            ' reset to -1 before the loop.
+                                            ' Even nodes stay unpowered, so visiting node 2, 4 or 6
+                                            ' lets node 1, 3 or 5 feed the connected object. The
+                                            ' link used is taken from node 1, 2 or 3 of the
+                                            ' connected object, not from the even node's own link,
+                                            ' which was reset to -1 before the loop.
                                             SimuTool_NodePower_Update(SimuTool_GetNodeLink(mThObj, 1), mObj, 1)
                                         ElseIf mNode.ID = 3 Then
                                             SimuTool_NodePower_Update(mNode.Link, mThObj, 2)
