@@ -221,9 +221,9 @@ Partial Public Class clsProject
                             Where(Function(o) o.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact3P AndAlso o.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1)
                             ' FindIndex returns -1 when no contact node shares the link, and that
                             ' contact is then skipped.
-                            Dim idxL1 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 1) = o.Link)
-                            Dim idxL2 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 2) = o.Link)
-                            Dim idxL3 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 3) = o.Link)
+                            Dim idxL1 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 4) = o.Link)
+                            Dim idxL2 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 5) = o.Link)
+                            Dim idxL3 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 6) = o.Link)
                             If idxL1 > -1 AndAlso idxL2 > -1 AndAlso idxL3 > -1 Then
                                 Dim nd1 As clsDrawNode = Nothing
                                 Dim nd2 As clsDrawNode = Nothing
@@ -273,12 +273,12 @@ Partial Public Class clsProject
 
             End If
 
-            If SimuTool_GetNodePowerType(obj, 4) = mdlDrawNode.Enum_DrawNode_PowerType.TBD _
-                AndAlso SimuTool_GetNodePowerType(obj, 5) = mdlDrawNode.Enum_DrawNode_PowerType.TBD _
-                AndAlso SimuTool_GetNodePowerType(obj, 6) = mdlDrawNode.Enum_DrawNode_PowerType.TBD Then
-                If SimuTool_GetNodeLink(obj, 4) <> 0 _
-                AndAlso SimuTool_GetNodeLink(obj, 4) <> SimuTool_GetNodeLink(obj, 5) _
-                AndAlso SimuTool_GetNodeLink(obj, 4) <> SimuTool_GetNodeLink(obj, 6) Then
+            If SimuTool_GetNodePowerType(obj, 1) = mdlDrawNode.Enum_DrawNode_PowerType.TBD _
+                AndAlso SimuTool_GetNodePowerType(obj, 2) = mdlDrawNode.Enum_DrawNode_PowerType.TBD _
+                AndAlso SimuTool_GetNodePowerType(obj, 3) = mdlDrawNode.Enum_DrawNode_PowerType.TBD Then
+                If SimuTool_GetNodeLink(obj, 1) <> 0 _
+                AndAlso SimuTool_GetNodeLink(obj, 1) <> SimuTool_GetNodeLink(obj, 2) _
+                AndAlso SimuTool_GetNodeLink(obj, 1) <> SimuTool_GetNodeLink(obj, 3) Then
                     For Each obj2 In Objects.
                             Where(Function(o) o.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact3P AndAlso o.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1)
                         Dim idxL1 As Integer = obj2.DrawNode.FindIndex(Function(o) SimuTool_GetNodeLink(obj, 1) = o.Link)

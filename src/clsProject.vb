@@ -288,8 +288,8 @@ Partial Public Class clsProject
         If MouseInfo_DownRight.Active Then
             Dim objClicked = MouseInfo_DownRight.Obj
             If objClicked?.DrawID IsNot Nothing Then
-                Dim c_rel_GL = New Drawing.PointF(MouseInfo_DownLeft.C_GLmm.X - objClicked.XY.X,
-                                                  MouseInfo_DownLeft.C_GLmm.Y - objClicked.XY.Y)
+                Dim c_rel_GL = New Drawing.PointF(MouseInfo_DownRight.C_GLmm.X - objClicked.XY.X,
+                                                  MouseInfo_DownRight.C_GLmm.Y - objClicked.XY.Y)
                 For Each obj In Objects.Where(Function(o) ExistObj_MouseDown_RunningRight(objClicked.DrawID, objClicked.Type, o))
                     obj.MouseDown_RunningRight(c_rel_GL)
                 Next
