@@ -46,7 +46,7 @@ Partial Public Class clsProject
                     ' The error is logged unless both the node's owner and the donor's owner are
                     ' ground systems. Ground-to-ground links are allowed.
                     If SimuTool_ObjSimuCategory(obj_x1) <> Enum_ObjSimuCategory.GroundSystem OrElse SimuTool_ObjSimuCategory(obj_x2) <> Enum_ObjSimuCategory.GroundSystem Then
-                        SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Direct connection detected between power sources '" & obj_x1.DrawID.Name & "' and '" & obj_x2.DrawID.Name & "'.")
+                        SimuLog_AddMessage(Enum_SimuLog_Level.Error, "Direct connection detected between power sources '" & obj_x1.DrawID?.Name & "' and '" & obj_x2.DrawID?.Name & "'.")
                     End If
                 End If
 
@@ -128,7 +128,7 @@ Partial Public Class clsProject
     ''' </summary>
     Private Sub SimuTool_State_Update_Aux_ByObj(obj As clsObject)
 
-        For Each obj_x In Objects.Where(Function(o) o.DrawID.Name = obj.DrawID.Name)
+        For Each obj_x In Objects.Where(Function(o) o.DrawID?.Name = obj.DrawID.Name)
 
             Select Case True
                 Case obj.Type = mdl_Object.Enum_ObjType.Wiring_CoilStandard AndAlso (obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactNO OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactNC OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_AuxContactChangeover OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact2P OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact3P OrElse obj_x.Type = mdl_Object.Enum_ObjType.Wiring_PowerContact4P)

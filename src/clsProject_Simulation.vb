@@ -11,9 +11,9 @@ Partial Public Class clsProject
     ''' Spreads power across the drawing until it settles. First, contactors that have a connected
     ''' object get their pole outputs 2, 4 and 6 reset. Then each pass does two things: it moves
     ''' power through switching devices according to their DrawInfoState, and after that it moves
-    ''' power between the powered nodes of every object. Power that reaches an object already
-    ''' visited in the current pass is only passed on in the next pass, which is why the stages
-    ''' repeat until the TBD count stops changing.
+    ''' power between the nodes of one terminal (same ID) of every object. Power that reaches an
+    ''' object already visited in the current pass is only passed on in the next pass, which is why
+    ''' the stages repeat until the TBD count stops changing.
     ''' </summary>
     Private Sub Simu_NodePower_Set_ByInOut()
         'Reset
@@ -47,27 +47,27 @@ Partial Public Class clsProject
             ' changed.
             mOldCount = SimuTool_NodePower_Count(Enum_DrawNode_PowerType.TBD)
             'Set Power by In
-            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
-                ' For the two-way pairs below, whichever end is powered feeds the other end, so a
-                ' pair behaves the same whichever side the supply comes from. If an update marks a
-                ' later node of this same object as powered, the lazy Where still visits that node
+            For Each mObj As clsObject In Objects.Where(Function(o) SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Wiring_PowerLine AndAlso SimuTool_ObjSimuCategory(o) <> Enum_ObjSimuCategory.Mounting_PowerLine AndAlso o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
+                ' Only unpowered, linked nodes are visited; each takes power from the other end of
+                ' its pair, so a pair behaves the same whichever side the supply comes from. If an
+                ' update powers a later node of this same object, the lazy Where skips that node
                 ' in this pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' Types not listed in this Select pass nothing between their own nodes in this
                     ' stage. The "by out" stage below still visits them.
                     Select Case mObj.Type
                         Case mdl_Object.Enum_ObjType.Wiring_EConvTrafoMono, mdl_Object.Enum_ObjType.Mounting_DINDevTrafoMono4M, mdl_Object.Enum_ObjType.Mounting2D_DINDevTrafoMonoACAC4M
-                            ' When CanTransfer is True, node 1 is updated from the link of node 3
-                            ' and node 2 from the link of node 4. Nothing flows from 1 or 2
-                            ' towards 3 or 4 in this case. When it is False there is no Exit For,
-                            ' so the remaining powered nodes are checked again and get the same
+                            ' When CanTransfer is True, node 1 feeds the link of node 3 and node
+                            ' 2 the link of node 4. Nothing flows from 3 or 4 back towards 1 or
+                            ' 2 in this case. When it is False there is no Exit For, so the
+                            ' remaining unpowered nodes are checked again and get the same
                             ' result.
                             If SimuTool_NodePower_TrafoMono_CanTransfer(mObj) Then
                                 SimuTool_NodePower_Update(SimuTool_GetNodeLink(mObj, 3), mObj, 1)
                                 SimuTool_NodePower_Update(SimuTool_GetNodeLink(mObj, 4), mObj, 2)
                                 ' Leaving the node loop here means the two updates run only once
-                                ' per object per pass, whichever input node happened to be
-                                ' powered.
+                                ' per object per pass, whichever unpowered node was visited
+                                ' first.
                                 Exit For
                             End If
 
@@ -163,9 +163,9 @@ Partial Public Class clsProject
                                 End If
                             End If
 
-                        ' Power flows in one direction only. In State1, node 1 feeds node 3 and
-                        ' node 2 feeds node 4. Power found on node 3 or 4 is never passed back to
-                        ' node 1 or 2 in this stage.
+                        ' Power flows in one direction only. In State1, node 3 feeds node 1 and
+                        ' node 4 feeds node 2. Power found on node 1 or 2 is never passed back to
+                        ' node 3 or 4 in this stage.
                         Case mdl_Object.Enum_ObjType.Mounting_EnergyMetLN, mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLN
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 Then
                                 If mNode.ID = 1 Then
@@ -317,7 +317,7 @@ Partial Public Class clsProject
                             End If
 
                         ' Power flows in one direction only, like the single-phase meter. In
-                        ' State1, nodes 1 to 4 feed nodes 5 to 8 in order. Power on nodes 5 to 8
+                        ' State1, nodes 5 to 8 feed nodes 1 to 4 in order. Power on nodes 1 to 4
                         ' is not passed back.
                         Case mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN, mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLLLN
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 Then
@@ -560,8 +560,8 @@ Partial Public Class clsProject
                             End If
 
                         Case mdl_Object.Enum_ObjType.Mounting_WallDevRelay1P2St1, mdl_Object.Enum_ObjType.Mounting2D_WallDevRelay1P2St1
-                            ' Power flows in one direction only, from node 1 to node 2, in State1
-                            ' or State2. Power on node 2 does not return to node 1 here.
+                            ' Power flows in one direction only, from node 2 to node 1, in State1
+                            ' or State2. Power on node 1 does not return to node 2 here.
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 OrElse mObj.DrawInfoState = Enum_DrawInfoState.State2 Then
                                 If mNode.ID = 1 Then
                                     SimuTool_NodePower_Update(mNode.Link, mObj, 2)
@@ -580,9 +580,9 @@ Partial Public Class clsProject
                             End If
 
                         Case mdl_Object.Enum_ObjType.Mounting_WallDevRelay2P4St1, mdl_Object.Enum_ObjType.Mounting2D_WallDevRelay2P4St1
-                            ' Every path runs one way into node 3. In States 1 and 2 it is fed
-                            ' from both 1 and 2. In States 3 and 4 it is fed from 1 only, and in
-                            ' States 5 and 6 from 2 only. State0 feeds nothing.
+                            ' Every path runs one way out of node 3. In States 1 and 2 it feeds
+                            ' both 1 and 2. In States 3 and 4 it feeds 1 only, and in States 5
+                            ' and 6 2 only. State0 feeds nothing.
                             If mObj.DrawInfoState = Enum_DrawInfoState.State1 OrElse mObj.DrawInfoState = Enum_DrawInfoState.State2 Then
                                 If mNode.ID = 1 Then
                                     SimuTool_NodePower_Update(mNode.Link, mObj, 3)
@@ -826,17 +826,18 @@ Partial Public Class clsProject
                                     ' though the contactor itself is in State1.
                                     If mThObj.DrawInfoState = Enum_DrawInfoState.State0 Then
                                         If mNode.ID = 1 Then
-                                            ' Odd nodes feed the connected object instead of the
-                                            ' contactor's own outputs. Node 1 updates its node 1,
-                                            ' node 3 its node 2, and node 5 its node 3, each using
-                                            ' the contactor node's own link.
+                                            ' Unpowered odd nodes take power from the connected
+                                            ' object instead of the contactor's own outputs. Node 1
+                                            ' is fed by its node 1, node 3 by its node 2, and node
+                                            ' 5 by its node 3, each on the contactor node's own
+                                            ' link.
                                             SimuTool_NodePower_Update(mNode.Link, mThObj, 1)
                                         ElseIf mNode.ID = 2 Then
-                                            ' Even nodes feed back into the contactor. Power on
-                                            ' node 2, 4 or 6 updates node 1, 3 or 5. The link used
-                                            ' is taken from node 1, 2 or 3 of the connected
-                                            ' object, not from the even node's own link, which was
-                                            ' reset to -1 before the loop.
+                                            ' Even nodes stay unpowered, so visiting node 2, 4 or 6
+                                            ' lets node 1, 3 or 5 feed the connected object. The
+                                            ' link used is taken from node 1, 2 or 3 of the
+                                            ' connected object, not from the even node's own link,
+                                            ' which was reset to -1 before the loop.
                                             SimuTool_NodePower_Update(SimuTool_GetNodeLink(mThObj, 1), mObj, 1)
                                         ElseIf mNode.ID = 3 Then
                                             SimuTool_NodePower_Update(mNode.Link, mThObj, 2)
@@ -1153,27 +1154,23 @@ Partial Public Class clsProject
             Next
 
             'Set Power by out
-            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
+            For Each mObj As clsObject In Objects.Where(Function(o) o.DrawNode.Any(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0))
                 ' This stage runs after the state-based stage and, unlike it, includes power-line
-                ' objects. For each powered, linked node mNode, every powered, linked node of the
-                ' same object is visited, mNode itself included. Both filters are evaluated
-                ' lazily, so a node that an update powers can still be reached later in
-                ' this same pass.
-                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                ' objects. For each unpowered, linked node mNode, every powered, linked node of the
+                ' same object with the same ID (the same terminal, drawn as several nodes) is
+                ' visited. Both filters are evaluated lazily, so a node that an update powers is
+                ' skipped later in this same pass.
+                For Each mNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType = Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
                     ' ln starts as the outer node; its group and type are written on every inner
                     ' step.
                     Dim ln = mNode
-                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
-                        ' Before each update, ln takes nNode's group and type. When the inner loop
-                        ' finishes, the group left on ln is the one from the last node visited.
-                        ' Example: an object with three powered, linked nodes A, B and C runs the
-                        ' inner loop 3 times for each of them, which gives 9 updates for that
-                        ' object in one pass.
+                    For Each nNode As clsDrawNode In mObj.DrawNode.Where(Function(n) n.ID = mNode.ID AndAlso n.PowerSimuType <> Enum_DrawNode_PowerType.TBD AndAlso n.Link <> 0)
+                        ' Before each update, ln takes nNode's group and type, so the terminal's
+                        ' power reaches the outer node.
                         ln.PowerSimuGroup = nNode.PowerSimuGroup
                         ln.PowerSimuType = nNode.PowerSimuType
                         ' The link passed is always ln.Link, and the inner loop never assigns it.
-                        ' Every powered node of the object is therefore updated from the outer
-                        ' node's link, including the outer node itself when nNode is mNode.
+                        ' The outer node's link is therefore updated from the terminal's power.
                         SimuTool_NodePower_Update(ln.Link, mObj, nNode.ID)
                     Next
                 Next
