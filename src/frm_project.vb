@@ -114,7 +114,7 @@ Public Class frm_project
                 MessageBoxButtons.YesNoCancel,
                 MessageBoxIcon.Exclamation)
             If oMessageBoxWarning = Windows.Forms.DialogResult.Yes Then
-                MainForm.mnu_file_project_save.PerformClick()
+                Project.Save()
                 MouseCursor_HideShow(True)
                 MainForm.ToolProject_Reset() 'Important if the Project is currently Running
             ElseIf oMessageBoxWarning = Windows.Forms.DialogResult.Cancel Then
