@@ -620,7 +620,7 @@ Partial Class frm_main
         Me.mnu_file_project_saveas.Image = My.Resources.Resources.mnu_file_project_saveas
         Me.mnu_file_project_saveas.Name = "mnu_file_project_saveas"
         Me.mnu_file_project_saveas.Size = New System.Drawing.Size(146, 22)
-        Me.mnu_file_project_saveas.Text = "Saver as..."
+        Me.mnu_file_project_saveas.Text = "Save as..."
         '
         'mnu_file_project_exportpdf
         '

@@ -75,7 +75,7 @@ Partial Class frm_main
         tool_project_zoomout.ImageTransparentColor = Color.Magenta
         tool_project_zoomout.Name = "tool_project_zoomout"
         tool_project_zoomout.Size = New System.Drawing.Size(23, 22)
-        tool_project_zoomout.Text = "Add sheet"
+        tool_project_zoomout.Text = "Zoom out"
         '
         'tool_project_zoomtext
         '
