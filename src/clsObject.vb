@@ -868,7 +868,7 @@ Public Class clsObject
     ''' Bounding box of all primitives, node labels and the DrawID label. rotate_flip_on_zero
     ''' computes it around (0,0) instead of XY. add_border grows it by 0.5 mm per side, except for
     ''' text. rotated_flipped applies Rotation, then the horizontal flip, then the vertical flip,
-    ''' all around the same origin.
+    ''' all around the same origin, which for a placed text is its first draw point.
     ''' </summary>
     Public Function GetArea(ByVal rotated_flipped As Boolean, ByVal rotate_flip_on_zero As Boolean, ByVal add_border As Boolean) As RectangleF
         Dim origin As New PointF(0, 0)
@@ -968,6 +968,7 @@ Public Class clsObject
         End If
 
         If rotated_flipped Then
+            If IsText() AndAlso Me IsNot Project.NewObject Then origin = New PointF(origin.X + DrawInfo(0).XYWHR(0).X1, origin.Y + DrawInfo(0).XYWHR(0).Y1)
             If Rotation <> Enum_ObjRotation.Rotate0 Then ToolCoord_RotateRectangleF(area, origin, Rotation)
             If FlippedHorizontally Then ToolCoord_FlipHorizontallyRectangleF(area, origin)
             If FlippedVertically Then ToolCoord_FlipVerticallyRectangleF(area, origin)

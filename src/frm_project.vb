@@ -167,6 +167,8 @@ Public Class frm_project
             If Active Then
                 Project.MouseInfo_UpSet(e.Location, e.Button)
                 Project.MouseUp()
+                ' A click gives the canvas the keyboard, also after a dialog opened by the click.
+                glc.Focus()
                 MainForm.ToolStyle_LoadCurrentProject()
 
                 ' Button state is cleared after handling, so the next click starts clean.
@@ -513,8 +515,8 @@ Public Class frm_project
             End If
 
             If obj.FlippedHorizontally OrElse obj.FlippedVertically Then
-                ' With FlippedHorizontally x is mirrored; otherwise y is.
-                GL.Scale(If(obj.FlippedHorizontally, -1, 1), If(obj.FlippedHorizontally, 1, -1), 1)
+                ' FlippedHorizontally mirrors x and FlippedVertically mirrors y, both when both are set.
+                GL.Scale(If(obj.FlippedHorizontally, -1, 1), If(obj.FlippedVertically, -1, 1), 1)
             End If
 
             If obj.Rotation <> Enum_ObjRotation.Rotate0 Then
