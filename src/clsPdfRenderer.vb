@@ -23,6 +23,44 @@ Public Class clsPdfRenderer
     Private _page As PdfPage
     Private _gfx As XGraphics
 
+    ''' <summary>
+    ''' The Core build of PDFsharp finds no font by itself, so the font resolver is set once, before
+    ''' the first renderer draws any text.
+    ''' </summary>
+    Shared Sub New()
+        GlobalFontSettings.FontResolver = New clsPdfFontResolver()
+    End Sub
+
+    ''' <summary>
+    ''' Maps the font names the code uses (Arial, Arial Narrow, Courier New) with bold and italic to
+    ''' their metric twins in Debian's fonts-liberation. Any other name gets Liberation Sans.
+    ''' </summary>
+    Private Class clsPdfFontResolver
+        Implements IFontResolver
+
+        Private Const FontFolder As String = "/usr/share/fonts/truetype/liberation/"
+
+        Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
+            Dim face As String
+            Select Case familyName
+                Case "Arial Narrow" : face = "LiberationSansNarrow"
+                Case "Courier New" : face = "LiberationMono"
+                Case Else : face = "LiberationSans"
+            End Select
+            ' The face name is the font file's name without ".ttf", e.g. "LiberationSans-BoldItalic".
+            If bold OrElse italic Then
+                face &= "-" & If(bold, "Bold", "") & If(italic, "Italic", "")
+            Else
+                face &= "-Regular"
+            End If
+            Return New FontResolverInfo(face)
+        End Function
+
+        Public Function GetFont(faceName As String) As Byte() Implements IFontResolver.GetFont
+            Return File.ReadAllBytes(FontFolder & faceName & ".ttf")
+        End Function
+    End Class
+
     Public Sub New()
         ' Pages are shown in one column, and no side panel opens when the PDF is viewed.
         _doc = New PdfDocument()
@@ -215,8 +253,9 @@ Public Class clsPdfRenderer
         ' Draw infos are painted in list order, so later ones cover earlier ones.
         For Each _di As clsDrawInfo In obj.DrawInfo
 
-            ' Only draw info in State0 is printed; any other state is skipped.
-            If _di.State = Enum_DrawInfoState.State0 OrElse _di.State = mdlDrawInfo.Enum_DrawInfoState.State0 Then
+            ' Entries in state Always are always printed. Any other entry is printed only when its
+            ' state matches obj.DrawInfoState, as on screen.
+            If _di.State = Enum_DrawInfoState.Always OrElse _di.State = obj.DrawInfoState Then
 
                 If _di.Primitive = Enum_DrawInfoPrimitive.Line Then
 
