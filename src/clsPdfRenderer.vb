@@ -417,7 +417,8 @@ Public Class clsPdfRenderer
                                    _xywhr.Width,
                                    _xywhr.Height,
                                    _di.GL_Image.Img,
-                                   _di.GL_Image.GL_ImagePosition)
+                                   _di.GL_Image.GL_ImagePosition,
+                                   _xywhr.Opacity)
                     Next
                 Else
                     ' An unknown primitive shows a message for each such draw info on each page
@@ -448,9 +449,10 @@ Public Class clsPdfRenderer
                 ' all of its nodes.
                 If Not (obj.IsPowerLineSchematic OrElse obj.IsPowerLineMounting) OrElse (i = 0 OrElse i = obj.DrawNode.Count - 1) Then
                     ' Objects in the two energy meter categories get markers only on nodes with ID
-                    ' up to 2 (Mounting_EnergyMetLN) or up to 4 (Mounting_EnergyMetLLLN). Any
-                    ' other type in those categories gets no markers at all.
-                    If Not (project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterMFase OrElse project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterTFase) OrElse ((obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4)) Then
+                    ' up to 2 (Mounting_EnergyMetLN, Mounting2D_EnergyMetLN) or up to 4
+                    ' (Mounting_EnergyMetLLLN, Mounting2D_EnergyMetLLLN), as on screen. Any other
+                    ' type in those categories gets no markers at all.
+                    If Not (project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterMFase OrElse project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterTFase) OrElse ((obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4)) Then
                         Dim ptm_PositionInSheet As PointF = project.GetPositionInSheet(New PointF(obj.XY.X + obj.DrawNode(i).XY.X,
                             obj.XY.Y + obj.DrawNode(i).XY.Y), sheet)
                         Dim style_color As clsStyleColor = New clsStyleColor().WithDrawNodeLinkedStyle()
@@ -763,11 +765,12 @@ Public Class clsPdfRenderer
 
     ''' <summary>
     ''' The image is reduced to at most 200 px per inch of its printed box before it is embedded. It
-    ''' is drawn into the full Width_mm × Height_mm box at the named anchor.
+    ''' is drawn into the full Width_mm × Height_mm box at the named anchor, faded by opacity as on
+    ''' screen.
     ''' </summary>
     Private Sub DrawImage(ByVal positionX_mm As Single, ByVal positionY_mm As Single,
                           ByVal Width_mm As Single, ByVal Height_mm As Single, ByVal img As Bitmap,
-                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition)
+                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition, ByVal opacity As Single)
 
         ' Moves the anchor to the image's top-left corner. A position not listed keeps (0,0).
         Dim ptm As PointF = Nothing
@@ -833,7 +836,11 @@ Public Class clsPdfRenderer
                 ' Clearing to transparent in a 32bpp ARGB bitmap keeps the source's alpha, and PNG
                 ' carries that alpha into the PDF.
                 g.Clear(Color.Transparent)
-                g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel)
+                ' The colour matrix scales every pixel's alpha by opacity.
+                Using attr As New ImageAttributes()
+                    attr.SetColorMatrix(New ColorMatrix() With {.Matrix33 = opacity})
+                    g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel, attr)
+                End Using
             End Using
 
             ' Conversione PdfSharp
