@@ -95,4 +95,22 @@ Public Class PdfTests
         Assert.Empty(UI.Errors)
     End Sub
 
+    <Fact>
+    Public Sub ExportPdf_OfUnsavedProject_WhenSaveIsCancelled_WarnsAndStops()
+        Dim prj = UI.NewProject()
+        Dim saveDialog = UI.Answer(Function(f) f.GetType().Name = "DialogForm", Sub(f) f.DialogResult = DialogResult.Cancel) ' Mono's form of the SaveFileDialog
+        Dim buttons As String() = Nothing
+        Dim warning = UI.Answer(Function(f) f.GetType().Name = "MessageBoxForm",
+                                Sub(f)
+                                    buttons = f.Controls.OfType(Of Button)().Select(Function(b) b.Text).ToArray()
+                                    f.DialogResult = DialogResult.OK
+                                End Sub)
+        UI.Run(Sub() UI.Main.mnu_file_project_exportpdf.PerformClick())
+        saveDialog.Wait()
+        warning.Wait()
+        ' "The project must be saved before exporting to PDF!" (OK only), not the export's Yes/No question.
+        Assert.Equal({"OK"}, buttons)
+        Assert.Empty(UI.Errors)
+    End Sub
+
 End Class
