@@ -23,6 +23,44 @@ Public Class clsPdfRenderer
     Private _page As PdfPage
     Private _gfx As XGraphics
 
+    ''' <summary>
+    ''' The Core build of PDFsharp finds no font by itself, so the font resolver is set once, before
+    ''' the first renderer draws any text.
+    ''' </summary>
+    Shared Sub New()
+        GlobalFontSettings.FontResolver = New clsPdfFontResolver()
+    End Sub
+
+    ''' <summary>
+    ''' Maps the font names the code uses (Arial, Arial Narrow, Courier New) with bold and italic to
+    ''' their metric twins in Debian's fonts-liberation. Any other name gets Liberation Sans.
+    ''' </summary>
+    Private Class clsPdfFontResolver
+        Implements IFontResolver
+
+        Private Const FontFolder As String = "/usr/share/fonts/truetype/liberation/"
+
+        Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
+            Dim face As String
+            Select Case familyName
+                Case "Arial Narrow" : face = "LiberationSansNarrow"
+                Case "Courier New" : face = "LiberationMono"
+                Case Else : face = "LiberationSans"
+            End Select
+            ' The face name is the font file's name without ".ttf", e.g. "LiberationSans-BoldItalic".
+            If bold OrElse italic Then
+                face &= "-" & If(bold, "Bold", "") & If(italic, "Italic", "")
+            Else
+                face &= "-Regular"
+            End If
+            Return New FontResolverInfo(face)
+        End Function
+
+        Public Function GetFont(faceName As String) As Byte() Implements IFontResolver.GetFont
+            Return File.ReadAllBytes(FontFolder & faceName & ".ttf")
+        End Function
+    End Class
+
     Public Sub New()
         ' Pages are shown in one column, and no side panel opens when the PDF is viewed.
         _doc = New PdfDocument()
@@ -215,8 +253,9 @@ Public Class clsPdfRenderer
         ' Draw infos are painted in list order, so later ones cover earlier ones.
         For Each _di As clsDrawInfo In obj.DrawInfo
 
-            ' Only draw info in State0 is printed; any other state is skipped.
-            If _di.State = Enum_DrawInfoState.State0 OrElse _di.State = mdlDrawInfo.Enum_DrawInfoState.State0 Then
+            ' Entries in state Always are always printed. Any other entry is printed only when its
+            ' state matches obj.DrawInfoState, as on screen.
+            If _di.State = Enum_DrawInfoState.Always OrElse _di.State = obj.DrawInfoState Then
 
                 If _di.Primitive = Enum_DrawInfoPrimitive.Line Then
 
@@ -378,7 +417,8 @@ Public Class clsPdfRenderer
                                    _xywhr.Width,
                                    _xywhr.Height,
                                    _di.GL_Image.Img,
-                                   _di.GL_Image.GL_ImagePosition)
+                                   _di.GL_Image.GL_ImagePosition,
+                                   _xywhr.Opacity)
                     Next
                 Else
                     ' An unknown primitive shows a message for each such draw info on each page
@@ -409,9 +449,10 @@ Public Class clsPdfRenderer
                 ' all of its nodes.
                 If Not (obj.IsPowerLineSchematic OrElse obj.IsPowerLineMounting) OrElse (i = 0 OrElse i = obj.DrawNode.Count - 1) Then
                     ' Objects in the two energy meter categories get markers only on nodes with ID
-                    ' up to 2 (Mounting_EnergyMetLN) or up to 4 (Mounting_EnergyMetLLLN). Any
-                    ' other type in those categories gets no markers at all.
-                    If Not (project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterMFase OrElse project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterTFase) OrElse ((obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4)) Then
+                    ' up to 2 (Mounting_EnergyMetLN, Mounting2D_EnergyMetLN) or up to 4
+                    ' (Mounting_EnergyMetLLLN, Mounting2D_EnergyMetLLLN), as on screen. Any other
+                    ' type in those categories gets no markers at all.
+                    If Not (project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterMFase OrElse project.SimuTool_ObjSimuCategory(obj) = clsProject.Enum_ObjSimuCategory.EnergyMeterTFase) OrElse ((obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLN AndAlso obj.DrawNode(i).ID <= 2) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4) OrElse (obj.Type = mdl_Object.Enum_ObjType.Mounting2D_EnergyMetLLLN AndAlso obj.DrawNode(i).ID <= 4)) Then
                         Dim ptm_PositionInSheet As PointF = project.GetPositionInSheet(New PointF(obj.XY.X + obj.DrawNode(i).XY.X,
                             obj.XY.Y + obj.DrawNode(i).XY.Y), sheet)
                         Dim style_color As clsStyleColor = New clsStyleColor().WithDrawNodeLinkedStyle()
@@ -724,11 +765,12 @@ Public Class clsPdfRenderer
 
     ''' <summary>
     ''' The image is reduced to at most 200 px per inch of its printed box before it is embedded. It
-    ''' is drawn into the full Width_mm × Height_mm box at the named anchor.
+    ''' is drawn into the full Width_mm × Height_mm box at the named anchor, faded by opacity as on
+    ''' screen.
     ''' </summary>
     Private Sub DrawImage(ByVal positionX_mm As Single, ByVal positionY_mm As Single,
                           ByVal Width_mm As Single, ByVal Height_mm As Single, ByVal img As Bitmap,
-                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition)
+                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition, ByVal opacity As Single)
 
         ' Moves the anchor to the image's top-left corner. A position not listed keeps (0,0).
         Dim ptm As PointF = Nothing
@@ -794,7 +836,11 @@ Public Class clsPdfRenderer
                 ' Clearing to transparent in a 32bpp ARGB bitmap keeps the source's alpha, and PNG
                 ' carries that alpha into the PDF.
                 g.Clear(Color.Transparent)
-                g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel)
+                ' The colour matrix scales every pixel's alpha by opacity.
+                Using attr As New ImageAttributes()
+                    attr.SetColorMatrix(New ColorMatrix() With {.Matrix33 = opacity})
+                    g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel, attr)
+                End Using
             End Using
 
             ' Conversione PdfSharp
