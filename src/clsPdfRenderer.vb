@@ -229,7 +229,7 @@ Public Class clsPdfRenderer
             End If
 
             If obj.FlippedHorizontally OrElse obj.FlippedVertically Then
-                _gfx.ScaleTransform(If(obj.FlippedHorizontally, -1, 1), If(obj.FlippedHorizontally, 1, -1))
+                _gfx.ScaleTransform(If(obj.FlippedHorizontally, -1, 1), If(obj.FlippedVertically, -1, 1))
             End If
 
             If obj.Rotation <> 0 Then
