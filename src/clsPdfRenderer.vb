@@ -417,8 +417,7 @@ Public Class clsPdfRenderer
                                    _xywhr.Width,
                                    _xywhr.Height,
                                    _di.GL_Image.Img,
-                                   _di.GL_Image.GL_ImagePosition,
-                                   _xywhr.Opacity)
+                                   _di.GL_Image.GL_ImagePosition)
                     Next
                 Else
                     ' An unknown primitive shows a message for each such draw info on each page
@@ -765,12 +764,11 @@ Public Class clsPdfRenderer
 
     ''' <summary>
     ''' The image is reduced to at most 200 px per inch of its printed box before it is embedded. It
-    ''' is drawn into the full Width_mm × Height_mm box at the named anchor, faded by opacity as on
-    ''' screen.
+    ''' is drawn into the full Width_mm × Height_mm box at the named anchor.
     ''' </summary>
     Private Sub DrawImage(ByVal positionX_mm As Single, ByVal positionY_mm As Single,
                           ByVal Width_mm As Single, ByVal Height_mm As Single, ByVal img As Bitmap,
-                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition, ByVal opacity As Single)
+                          ByVal gl_imageposition As clsGLImage.Enum_GL_ImagePosition)
 
         ' Moves the anchor to the image's top-left corner. A position not listed keeps (0,0).
         Dim ptm As PointF = Nothing
@@ -836,11 +834,7 @@ Public Class clsPdfRenderer
                 ' Clearing to transparent in a 32bpp ARGB bitmap keeps the source's alpha, and PNG
                 ' carries that alpha into the PDF.
                 g.Clear(Color.Transparent)
-                ' The colour matrix scales every pixel's alpha by opacity.
-                Using attr As New ImageAttributes()
-                    attr.SetColorMatrix(New ColorMatrix() With {.Matrix33 = opacity})
-                    g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel, attr)
-                End Using
+                g.DrawImage(img, New Rectangle(0, 0, finalW, finalH), 0, 0, srcW, srcH, GraphicsUnit.Pixel)
             End Using
 
             ' Conversione PdfSharp
