@@ -3,33 +3,17 @@ Imports System.Threading.Tasks
 
 Public Class SheetTests
 
-    ''' <summary>
-    ''' UI.Answer for the form matched, once the form knows its thread: under Mono a form's handle shows
-    ''' a moment before that, and Invoke would then run the action on the waiting thread.
-    ''' </summary>
-    Private Shared Function Answer(match As Func(Of Form, Boolean), action As Action(Of Form)) As Task
-        Return UI.Answer(Function(f) match(f) AndAlso f.InvokeRequired, action)
-    End Function
-
-    ''' <summary>File &gt; New with the dialog's defaults, as UI.NewProject does; gives back the new window.</summary>
-    Private Shared Function NewProject() As frm_project
-        Dim dialog = Answer(Function(f) TypeOf f Is frm_main_project_new, Sub(f) CType(f, frm_main_project_new).btt_set.PerformClick())
-        UI.Run(Sub() UI.Main.mnu_file_project_new.PerformClick())
-        dialog.Wait()
-        Return UI.Run(Function() CType(UI.Main.ActiveMdiChild, frm_project))
-    End Function
-
     ''' <summary>Clicks a menu item and runs the action on the dialog of type T it opens; the action must close it.</summary>
     Private Shared Sub UseDialog(Of T As Form)(item As ToolStripMenuItem, action As Action(Of T))
-        Dim answered = Answer(Function(f) TypeOf f Is T,
-                              Sub(f)
-                                  Try
-                                      action(CType(f, T))
-                                  Catch
-                                      f.Close()
-                                      Throw
-                                  End Try
-                              End Sub)
+        Dim answered = UI.Answer(Function(f) TypeOf f Is T,
+                                 Sub(f)
+                                     Try
+                                         action(CType(f, T))
+                                     Catch
+                                         f.Close()
+                                         Throw
+                                     End Try
+                                 End Sub)
         UI.Run(Sub() item.PerformClick())
         answered.Wait()
     End Sub
@@ -37,14 +21,14 @@ Public Class SheetTests
     ''' <summary>Answers the next message box with OK and gives back its text.</summary>
     Private Shared Function AnswerMessage() As Task(Of String)
         Dim text As String = Nothing
-        Return Answer(Function(f) f.GetType().Name = "MessageBoxForm",
-                      Sub(f)
-                          text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                          f.DialogResult = DialogResult.OK
-                      End Sub).ContinueWith(Function(t)
-                                                t.Wait()
-                                                Return text
-                                            End Function)
+        Return UI.Answer(Function(f) f.GetType().Name = "MessageBoxForm",
+                         Sub(f)
+                             text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                             f.DialogResult = DialogResult.OK
+                         End Sub).ContinueWith(Function(t)
+                                                   t.Wait()
+                                                   Return text
+                                               End Function)
     End Function
 
     ''' <summary>Hands the control a key-up message, as the window system does when a key is released over it.</summary>
@@ -55,7 +39,7 @@ Public Class SheetTests
 
     <Fact>
     Public Sub Sheets_AddRenameEditTitleBlockRemove_ThroughProjectMenu()
-        Dim prj = NewProject()
+        Dim prj = UI.NewProject()
         Dim p = prj.Project
         Assert.Equal("Unsaved", UI.Run(Function() prj.Text))
 
@@ -103,7 +87,7 @@ Public Class SheetTests
 
     <Fact>
     Public Sub SheetDialogs_RefuseTheOnlySheetAndNoSelection_NameBlankAsUnnamed()
-        Dim prj = NewProject()
+        Dim prj = UI.NewProject()
         Dim p = prj.Project
 
         Dim msg = AnswerMessage()
@@ -138,7 +122,7 @@ Public Class SheetTests
 
     <Fact>
     Public Sub TitleBlockEdit_KeepsEditsAcrossSheets_CancelAndEscapeDiscardThem()
-        Dim prj = NewProject()
+        Dim prj = UI.NewProject()
         Dim p = prj.Project
         UseDialog(Of frm_main_project_sheet_add)(UI.Main.mnu_project_sheetadd, Sub(d) d.btt_set.PerformClick())
         UI.Run(Sub() prj.FormTitleUpdate(False))
@@ -172,7 +156,7 @@ Public Class SheetTests
 
     <Fact>
     Public Sub Sheets_AddAndRemove_KeepObjectsOnTheirSheet_RemoveDropsThoseOnTheRemovedOne()
-        Dim prj = NewProject()
+        Dim prj = UI.NewProject()
         Dim p = prj.Project
         Dim first = p.Sheets(0)
         UI.Run(Sub() p.AddObject(New clsObject(p, Enum_ObjType.Plan_JunctionBox) With {.XY = New PointF(first.XY.X + 50, first.XY.Y + 60)}, False))
