@@ -457,6 +457,8 @@ Partial Public Class frm_main
     ''' </summary>
     Public Sub ToolProject_SimuLog_FormUpdate()
 
+        ' The simulation loop calls this from its own thread: the toolbar is updated on the form's.
+        If InvokeRequired Then BeginInvoke(Sub() ToolProject_SimuLog_FormUpdate()) : Return
         Dim prj = GetCurrentProject
         tool_project_runlog.Text = "Simulation Log (I:" & prj.Project.SimuLog_InfoCount.ToString & " - W:" & prj.Project.SimuLog_WarningCount.ToString & " - E:" & prj.Project.SimuLog_ErrorCount.ToString & ")"
 

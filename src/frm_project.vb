@@ -291,7 +291,8 @@ Public Class frm_project
         glc.Invalidate()
     End Sub
     Private Sub glcRefreshBySimu()
-        glc.Invalidate()
+        ' Raised on the simulation loop's thread: the view is invalidated on its own.
+        If glc.InvokeRequired Then glc.BeginInvoke(Sub() glc.Invalidate()) Else glc.Invalidate()
     End Sub
     Private Sub glc_UpdateViewport()
         glc.MakeCurrent()

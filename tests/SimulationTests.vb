@@ -270,6 +270,8 @@ Public Class SimulationTests
                End Sub)
         Run(prj)
         Assert.True(WaitFor(Function() Logged(prj, clsProject.Enum_SimuLog_Level.Error, "Short circuit detected on 'E1'.")))
+        ' The loop's log messages reach the toolbar's count.
+        Assert.True(WaitFor(Function() UI.Run(Function() UI.Main.tool_project_runlog.Text).EndsWith($"E:{prj.Project.SimuLog_ErrorCount})")))
         Assert.True(LoopAlive(prj))
         [Stop](prj)
     End Sub

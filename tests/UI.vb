@@ -34,11 +34,13 @@ Public Module UI
 
     ''' <summary>
     ''' Under Mono a form's handle shows a moment before the form knows its thread; until then
-    ''' Invoke would run on the waiting thread, so such a form is not found yet.
+    ''' Invoke would run on the waiting thread, so such a form is not found yet. A dialog is found
+    ''' once it shows, so an answer is neither lost before its modal loop starts nor given to one
+    ''' that is closing.
     ''' </summary>
     Private Function FindForm(match As Func(Of Form, Boolean)) As Form
         For i = 1 To 1200
-            Dim found = Application.OpenForms.Cast(Of Form).ToList().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.InvokeRequired AndAlso match(f))
+            Dim found = Application.OpenForms.Cast(Of Form).ToList().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.InvokeRequired AndAlso f.Visible AndAlso match(f))
             If found IsNot Nothing Then Return found
             Thread.Sleep(50)
         Next
