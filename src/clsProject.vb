@@ -305,10 +305,10 @@ Partial Public Class clsProject
         Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
     End Function
     Private Function ExistObj_MouseDown_RunningRight(draw_id As clsDrawID, type As Enum_ObjType, obj As clsObject) As Boolean
-        Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
+        Return ExistObj_MouseDown_RunningLeft(draw_id, type, obj)
     End Function
     Private Function ExistObj_MouseUp_RunningLeft(draw_id As clsDrawID, type As Enum_ObjType, obj As clsObject) As Boolean
-        Return obj.Type = type AndAlso obj.DrawID.Name = draw_id.Name
+        Return ExistObj_MouseDown_RunningLeft(draw_id, type, obj)
     End Function
     Private Sub MouseMove_NotRunning()
         If NewObject IsNot Nothing Then

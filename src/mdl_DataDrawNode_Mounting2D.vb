@@ -58,11 +58,8 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' 42 x 7 outline matches the 41 x 6 Mounting bar, and both place their DrawID at (0, -5).
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_GroundingEarthTerminal5(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-10, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(0, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(10, 2.5)})
+        ' Same terminals as SetDrawNode_Mounting_GroundingTerminal5.
+        SetDrawNode_Mounting_GroundingTerminal5(obj)
     End Sub
 
     ''' <summary>
@@ -70,16 +67,8 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' 67 x 7 outline matches the 66 x 6 Mounting bar.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_GroundingEarthTerminal10(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-22.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-17.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-12.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-7.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(2.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(7.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(12.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(17.5, 2.5)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(22.5, 2.5)})
+        ' Same terminals as SetDrawNode_Mounting_GroundingTerminal10.
+        SetDrawNode_Mounting_GroundingTerminal10(obj)
     End Sub
 
     ''' <summary>
@@ -155,24 +144,16 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' joins 1-2 and 3-4 in State0, 1-4 and 2-3 in State1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_WallDevDPDT(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-4, -10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("L1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, 3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-2, -10)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-4, 10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, -3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2, 10)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2, -10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("L2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, 3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(4, -10)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(2, 10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, -3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(4, 10)})
+        ' Same terminals as SetDrawNode_Mounting2D_WallDevDPST.
+        SetDrawNode_Mounting2D_WallDevDPST(obj)
     End Sub
 
     ''' <summary>
     ''' Push button with the terminals of SetDrawNode_Mounting_WallDevPushButton, both on y = -10.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_WallDevPushButton(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-4, -10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("L", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, 3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-2, -10)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(2, -10), .StyleColor = New clsStyleColor().WithWhiteTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1, 3.5)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(4, -10)})
+        ' Same terminals as SetDrawNode_Mounting2D_WallDevSPST.
+        SetDrawNode_Mounting2D_WallDevSPST(obj)
     End Sub
 
     ''' <summary>
@@ -443,10 +424,8 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' SetDrawNode_Mounting_DINDevRCCB1MCompact.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevRCCB1M2P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB1M1PN.
+        SetDrawNode_Mounting2D_DINDevMCB1M1PN(obj)
     End Sub
 
     ''' <summary>
@@ -454,10 +433,8 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' SetDrawNode_Mounting_DINDevRCCB2M.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevRCCB2M2P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB2M1PN.
+        SetDrawNode_Mounting2D_DINDevMCB2M1PN(obj)
     End Sub
 
     ''' <summary>
@@ -465,22 +442,16 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' SetDrawNode_Mounting_DINDevRCCB4M.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevRCCB4M4P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-13.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-13.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("3", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(-4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("4", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("5", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 6, .XY = New PointF(4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("6", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 7, .XY = New PointF(13.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 8, .XY = New PointF(13.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB4M3PN.
+        SetDrawNode_Mounting2D_DINDevMCB4M3PN(obj)
     End Sub
 
     ''' <summary>
     ''' One pole, terminals 1 and 2, as in SetDrawNode_Mounting_DINDevFuseSDisc1M.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD1M1P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(0, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(0, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB1M1P.
+        SetDrawNode_Mounting2D_DINDevMCB1M1P(obj)
     End Sub
 
     ''' <summary>
@@ -488,10 +459,8 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' The simulation joins 3-4 in every state but State0.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD1M1PN(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB1M1PN.
+        SetDrawNode_Mounting2D_DINDevMCB1M1PN(obj)
     End Sub
 
     ''' <summary>
@@ -500,22 +469,16 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD2M2P(ByVal obj As clsObject)
         ' The picture draws two phase symbols and no N symbol, so both poles are numbered.
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("3", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("4", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB2M2P.
+        SetDrawNode_Mounting2D_DINDevMCB2M2P(obj)
     End Sub
 
     ''' <summary>
     ''' Three poles at the module centres, as in SetDrawNode_Mounting_DINDevFuseSDisc3M.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD3M3P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-9, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-9, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(0, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("3", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(0, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("4", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(9, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("5", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 6, .XY = New PointF(9, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("6", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB3M3P.
+        SetDrawNode_Mounting2D_DINDevMCB3M3P(obj)
     End Sub
 
     ''' <summary>
@@ -524,28 +487,16 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' picture draws the N symbol.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD3M3PN(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-9, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-9, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(0, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("3", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(0, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("4", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(6.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("5", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 6, .XY = New PointF(6.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("6", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 7, .XY = New PointF(11.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 8, .XY = New PointF(11.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("N", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB3M3PN.
+        SetDrawNode_Mounting2D_DINDevMCB3M3PN(obj)
     End Sub
 
     ''' <summary>
     ''' Four poles at the module centres, as in SetDrawNode_Mounting_DINDevFuseSDisc4M.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevFUSELBSD4M4P(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-13.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(-13.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("3", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(-4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("4", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(4.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("5", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 6, .XY = New PointF(4.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("6", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 7, .XY = New PointF(13.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("7", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Top)})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 8, .XY = New PointF(13.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle1, .GL_Text = New clsGLText("8", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Bottom)})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevMCB4M4P.
+        SetDrawNode_Mounting2D_DINDevMCB4M4P(obj)
     End Sub
 
     ''' <summary>
@@ -694,77 +645,56 @@ Partial Module mdl_DataDrawNode_Mounting2D
     ''' SetDrawNode_Mounting_DINDevTimerOffDelay1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerOffDelay1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes and labels (15, 16, 18), as in SetDrawNode_Mounting_DINDevTimerOnOffDelay1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerOnOffDelay1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes and labels (15, 16, 18), as in SetDrawNode_Mounting_DINDevTimerOnOffDelay1Mt2.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerOnOffDelay1Mt2(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes and labels (15, 16, 18), as in SetDrawNode_Mounting_DINDevTimerPulseOnRelay1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerPulseOnRelay1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes with the labels 17, 18, 28, as in SetDrawNode_Mounting_DINDevTimerStarDelta1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerStarDelta1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("17", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("28", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt2.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt2(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes and labels (15, 16, 18), as in SetDrawNode_Mounting_DINDevTimerFlasherOn1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerFlasherOn1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
     ''' Same nodes and labels (15, 16, 18), as in SetDrawNode_Mounting_DINDevTimerFlasherOff1Mt1.
     ''' </summary>
     Public Sub SetDrawNode_Mounting2D_DINDevTimerFlasherOff1Mt1(ByVal obj As clsObject)
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 1, .XY = New PointF(-2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A1", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 2, .XY = New PointF(2.5, -20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("A2", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.4, 4.2)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 3, .XY = New PointF(-2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("15", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 4, .XY = New PointF(2.5, 15.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("16", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
-        obj.DrawNode.Add(New clsDrawNode With {.ID = 5, .XY = New PointF(2.5, 20.5), .StyleColor = New clsStyleColor().WithBlackTransparent, .StyleText = New clsStyleText().WithDrawNodeStyle2, .GL_Text = New clsGLText("18", .StyleColor, .StyleText, clsGLText.Enum_GL_TextPosition.Center_Middle, New PointF(1.5, -4)), .Editable = False})
+        ' Same terminals as SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1.
+        SetDrawNode_Mounting2D_DINDevTimerOnDelay1Mt1(obj)
     End Sub
 
     ''' <summary>
