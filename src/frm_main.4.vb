@@ -457,7 +457,8 @@ Partial Public Class frm_main
     ''' </summary>
     Public Sub ToolProject_SimuLog_FormUpdate()
 
-        ' The simulation loop calls this from its own thread: the toolbar is updated on the form's.
+        ' The simulation loop calls this from its own thread: BeginInvoke queues the update of the
+        ' toolbar and the log window on the form's thread and returns before it runs.
         If InvokeRequired Then BeginInvoke(Sub() ToolProject_SimuLog_FormUpdate()) : Return
         Dim prj = GetCurrentProject
         tool_project_runlog.Text = "Simulation Log (I:" & prj.Project.SimuLog_InfoCount.ToString & " - W:" & prj.Project.SimuLog_WarningCount.ToString & " - E:" & prj.Project.SimuLog_ErrorCount.ToString & ")"
@@ -466,14 +467,7 @@ Partial Public Class frm_main
         ' closed log window is not created just to be updated.
         Dim LogForm As frm_project_simulog = TryCast(Application.OpenForms("frm_project_simulog"), frm_project_simulog)
         If LogForm IsNot Nothing Then
-            ' Simulation code may call this from another thread. BeginInvoke queues LogUpdate on
-            ' the window's thread and returns before it runs.
-            If LogForm.InvokeRequired Then
-                LogForm.BeginInvoke(Sub() LogForm.LogUpdate())
-
-            Else
-                LogForm.LogUpdate()
-            End If
+            LogForm.LogUpdate()
         End If
 
     End Sub
