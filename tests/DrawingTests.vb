@@ -1,24 +1,11 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Jobs 7, 8 and 9: drawing, placing and editing through the toolbox, the style toolbar and the
 ''' project window's own mouse and key handlers, fed with window points.
 ''' </summary>
 Public Class DrawingTests
 
-    Private Shared Sub Raise(target As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
     Private Shared Sub Move(prj As frm_project, p As Point)
         Raise(prj.glc, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
-    End Sub
-
-    ''' <summary>Moves to the window point, then presses and releases the button there.</summary>
-    Private Shared Sub Click(prj As frm_project, p As Point, Optional button As MouseButtons = MouseButtons.Left)
-        Move(prj, p)
-        Raise(prj.glc, "OnMouseDown", New MouseEventArgs(button, 1, p.X, p.Y, 0))
-        Raise(prj.glc, "OnMouseUp", New MouseEventArgs(button, 1, p.X, p.Y, 0))
     End Sub
 
     Private Shared Sub Drag(prj As frm_project, p1 As Point, p2 As Point, button As MouseButtons)

@@ -2,17 +2,9 @@ Imports System.IO
 
 Public Class PdfTests
 
-    ''' <summary>A left click on the drawing, dx/dy pixels from its centre, as glc's mouse handlers pass it on.</summary>
+    ''' <summary>A left click on the drawing, dx/dy pixels from its centre.</summary>
     Private Shared Sub Click(prj As frm_project, dx As Integer, dy As Integer)
-        Dim pt As New Point(prj.glc.Width \ 2 + dx, prj.glc.Height \ 2 + dy)
-        prj.Project.MouseInfo_MoveSet(pt)
-        prj.Project.MouseMove()
-        prj.Project.MouseInfo_DownSet(pt, MouseButtons.Left)
-        prj.Project.MouseDown()
-        prj.Project.MouseInfo_UpSet(pt, MouseButtons.Left)
-        prj.Project.MouseUp()
-        prj.Project.MouseInfo_DownReset(MouseButtons.Left)
-        prj.Project.MouseInfo_UpReset(MouseButtons.Left)
+        UI.Click(prj, New Point(prj.glc.Width \ 2 + dx, prj.glc.Height \ 2 + dy))
     End Sub
 
     ''' <summary>pdftotext's text of the PDF, one string per page.</summary>

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class ProjectFileTests
 
@@ -14,12 +13,7 @@ Public Class ProjectFileTests
 
     ''' <summary>A left click on the drawing control at a window point, through its own mouse events.</summary>
     Private Shared Sub Click(prj As frm_project, x As Integer, y As Integer)
-        UI.Run(Sub()
-                   For Each ev In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
-                       GetType(Control).GetMethod(ev, BindingFlags.NonPublic Or BindingFlags.Instance).
-                           Invoke(prj.glc, {New MouseEventArgs(If(ev = "OnMouseMove", MouseButtons.None, MouseButtons.Left), 1, x, y, 0)})
-                   Next
-               End Sub)
+        UI.Run(Sub() UI.Click(prj, New Point(x, y)))
     End Sub
 
     ''' <summary>Clicks a toolbox item, then places its object with the clicks given (x, y pairs).</summary>

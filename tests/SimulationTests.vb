@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Threading
 Imports T = ValleTro.mdl_Object.Enum_ObjType
 Imports S = ValleTro.mdlDrawInfo.Enum_DrawInfoState
@@ -46,19 +45,13 @@ Public Class SimulationTests
                          CInt(prj.glc.Height / 2.0F + prj.ShiftGL.Y + y * 10 * prj.Zoom / 100))
     End Function
 
-    Private Shared Sub Raise(target As Control, handler As String, e As EventArgs)
-        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
     Private Shared Sub Mouse(prj As frm_project, handler As String, x As Single, y As Single, Optional button As MouseButtons = MouseButtons.Left)
         Dim p = Win(prj, x, y)
         Raise(prj.glc, handler, New MouseEventArgs(button, 1, p.X, p.Y, 0))
     End Sub
 
     Private Shared Sub Click(prj As frm_project, x As Single, y As Single)
-        Mouse(prj, "OnMouseMove", x, y, MouseButtons.None)
-        Mouse(prj, "OnMouseDown", x, y)
-        Mouse(prj, "OnMouseUp", x, y)
+        UI.Click(prj, Win(prj, x, y))
     End Sub
 
     Private Shared Function Place(prj As frm_project, type As T, x As Single, y As Single, name As String) As clsObject

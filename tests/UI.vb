@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
@@ -59,6 +60,18 @@ Public Module UI
     Public Function AnswerMessageBox(result As DialogResult) As Task
         Return Answer(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.DialogResult = result)
     End Function
+
+    ''' <summary>Calls a control's protected event method, as the window system does.</summary>
+    Public Sub Raise(target As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Moves to a window point of the drawing, then presses and releases the button there, through glc's own mouse handlers.</summary>
+    Public Sub Click(prj As frm_project, p As Point, Optional button As MouseButtons = MouseButtons.Left)
+        Raise(prj.glc, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
+        Raise(prj.glc, "OnMouseDown", New MouseEventArgs(button, 1, p.X, p.Y, 0))
+        Raise(prj.glc, "OnMouseUp", New MouseEventArgs(button, 1, p.X, p.Y, 0))
+    End Sub
 
     Public Sub Run(action As Action)
         Main.Invoke(action)
