@@ -968,7 +968,7 @@ Public Class clsObject
         End If
 
         If rotated_flipped Then
-            If IsText() AndAlso Me IsNot Project.NewObject Then origin = New PointF(origin.X + DrawInfo(0).XYWHR(0).X1, origin.Y + DrawInfo(0).XYWHR(0).Y1)
+            If (IsText() OrElse IsImage()) AndAlso Me IsNot Project.NewObject Then origin = New PointF(origin.X + DrawInfo(0).XYWHR(0).X1, origin.Y + DrawInfo(0).XYWHR(0).Y1)
             If Rotation <> Enum_ObjRotation.Rotate0 Then ToolCoord_RotateRectangleF(area, origin, Rotation)
             If FlippedHorizontally Then ToolCoord_FlipHorizontallyRectangleF(area, origin)
             If FlippedVertically Then ToolCoord_FlipVerticallyRectangleF(area, origin)

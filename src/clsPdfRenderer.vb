@@ -216,10 +216,10 @@ Public Class clsPdfRenderer
             ' reach that Restore.
             _gfx.Save()
 
-            ' A text object pivots about its first draw info's first point, and any other object
-            ' pivots about its own XY. A rotated or mirrored text object therefore needs
-            ' DrawInfo(0) to hold at least one XYWHR entry.
-            If obj.IsText Then
+            ' A text or image object pivots about its first draw info's first point, and any other
+            ' object pivots about its own XY. A rotated or mirrored text or image object therefore
+            ' needs DrawInfo(0) to hold at least one XYWHR entry.
+            If obj.IsText OrElse obj.IsImage Then
                 Dim txt_PositionInSheet As PointF = project.GetPositionInSheet(New PointF(obj.XY.X + obj.DrawInfo(0).XYWHR(0).X1,
                             obj.XY.Y + obj.DrawInfo(0).XYWHR(0).Y1), sheet)
                 _gfx.TranslateTransform(MmToXUnit(txt_PositionInSheet.X).Point, MmToXUnit(txt_PositionInSheet.Y).Point)
@@ -237,7 +237,7 @@ Public Class clsPdfRenderer
                 _gfx.RotateTransform(obj.Rotation)
             End If
 
-            If obj.IsText Then
+            If obj.IsText OrElse obj.IsImage Then
                 Dim txt_PositionInSheet As PointF = project.GetPositionInSheet(New PointF(obj.XY.X + obj.DrawInfo(0).XYWHR(0).X1,
                             obj.XY.Y + obj.DrawInfo(0).XYWHR(0).Y1), sheet)
                 ' This reverse move must use exactly the same pivot as the forward move above.

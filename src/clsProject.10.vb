@@ -97,8 +97,9 @@ Partial Public Class clsProject
     )
 
             If result = DialogResult.Yes Then
-                ' Opens the file with the application associated with PDF.
-                Process.Start(pdf_path)
+                ' Opens the file with the application associated with PDF. Mono hands no document to
+                ' one, so on Linux the desktop's opener, xdg-open, is given the path.
+                If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & pdf_path & """") Else Process.Start(pdf_path)
             End If
         End If
     End Sub

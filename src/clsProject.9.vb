@@ -520,7 +520,8 @@ Partial Public Class clsProject
         Next
     End Sub
     Public Sub BringForwardSelectedObjects()
-        Dim objs As List(Of clsObject) = Objects.Where(Function(o) o.Selected).ToList
+        ' Top-down, so adjacent selected objects move up as one. Example: [A*, B*, C] becomes [C, A, B].
+        Dim objs As List(Of clsObject) = Objects.Where(Function(o) o.Selected).Reverse.ToList
         For Each o As clsObject In objs
             Dim i As Integer = Objects.IndexOf(o)
             ' An object already at the top stays where it is.

@@ -32,6 +32,7 @@ Partial Public Class clsProject
                     Else
                         For Each obj In Objects.Where(Function(o) o.Selected AndAlso o.Type = Enum_ObjType.Obj_Image)
                             obj.IncreaseOpacity()
+                            PrjForm.FormTitleUpdate(True)
                         Next
                     End If
                 Case Keys.S
@@ -48,6 +49,7 @@ Partial Public Class clsProject
                     Else
                         For Each obj In Objects.Where(Function(o) o.Selected AndAlso o.Type = Enum_ObjType.Obj_Image)
                             obj.DecreaseOpacity()
+                            PrjForm.FormTitleUpdate(True)
                         Next
                     End If
 

@@ -41,6 +41,7 @@ Public Class frm_obj_text
                 ' The texture is rebuilt from the label's own colour and style, not the project's
                 ' current ones, so editing keeps its look.
                 PrjForm.Project.SelectedSingleObject.DrawInfo(0).GL_Text.ReLoadTexture(PrjForm.Project.SelectedSingleObject.DrawInfo(0).StyleColor, PrjForm.Project.SelectedSingleObject.DrawInfo(0).StyleText)
+                PrjForm.FormTitleUpdate(True)
             End If
 
             ' Setting DialogResult closes the modal dialog; empty text leaves it open.

@@ -499,17 +499,17 @@ Public Class frm_project
 
         'TRANSLATION ON X,Y AND SCALE
         Dim is_transformated As Boolean = False
-        ' Rotation and flipping act about obj.XY, or for a placed text about its first draw point.
-        ' The matrix moves the pivot to the origin, rotates, flips and moves it back. This push is
-        ' popped at the end only when is_transformated is set, so other objects keep the sheet
-        ' matrix.
+        ' Rotation and flipping act about obj.XY, or for a placed text or image about its first draw
+        ' point. The matrix moves the pivot to the origin, rotates, flips and moves it back. This
+        ' push is popped at the end only when is_transformated is set, so other objects keep the
+        ' sheet matrix.
         If obj.Rotation <> Enum_ObjRotation.Rotate0 OrElse obj.FlippedHorizontally OrElse obj.FlippedVertically Then
             GL.PushMatrix()
 
-            ' Text pivots on DrawInfo(0).XYWHR(0), so a rotated or flipped text needs at least one
-            ' draw entry holding one point. While it is being placed as NewObject it pivots on XY
+            ' Text and images pivot on DrawInfo(0).XYWHR(0), so a rotated or flipped one needs at
+            ' least one draw entry holding one point. While it is being placed as NewObject it pivots on XY
             ' instead.
-            If obj.IsText AndAlso obj IsNot Project.NewObject Then
+            If (obj.IsText OrElse obj.IsImage) AndAlso obj IsNot Project.NewObject Then
                 GL.Translate((obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * 10, (obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * 10, 0)
             Else
                 GL.Translate(obj.XY.X * 10, obj.XY.Y * 10, 0)
@@ -524,7 +524,7 @@ Public Class frm_project
                 GL.Rotate(obj.Rotation, 0, 0, 1)
             End If
 
-            If obj.IsText AndAlso obj IsNot Project.NewObject Then
+            If (obj.IsText OrElse obj.IsImage) AndAlso obj IsNot Project.NewObject Then
                 GL.Translate(-(obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * 10, -(obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * 10, 0)
             Else
                 GL.Translate(-obj.XY.X * 10, -obj.XY.Y * 10, 0)

@@ -13,13 +13,13 @@ Partial Module mdl_DataDrawInfo_Mounting2D
 
         bmp = ToolFile_LoadDRes("AccWireConn.png")
 
-        ' Both variants are 10 by 10. The ellipse is moved by half its size (-5, -5) so it is
-        ' centred on 0,0. The rectangle stays at 0,0 and its image is placed with Center_Middle.
+        ' Both variants are 10 by 10. The ellipse is drawn from its centre 0,0 with radii 5. The
+        ' rectangle stays at 0,0 and its image is placed with Center_Middle.
         With obj.DrawInfo
             .Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always,
                                        .Primitive = If(bmp Is Nothing, Enum_DrawInfoPrimitive.Ellipse, Enum_DrawInfoPrimitive.Rectangle),
                                        .XYWHR = New List(Of clsDrawInfoXYWHR) From {
-                                       New clsDrawInfoXYWHR With {.X1 = If(bmp Is Nothing, -5, 0), .Y1 = If(bmp Is Nothing, -5, 0), .Width = 10, .Height = 10, .Opacity = 1}},
+                                       New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = 0, .Width = 10, .Height = 10, .RadiusX = 5, .RadiusY = 5, .Opacity = 1}},
                                        .StyleColor = New clsStyleColor,
                                        .StyleShape = New clsStyleShape,
                                        .GL_Image = If(bmp Is Nothing, Nothing, New clsGLImage(bmp, clsGLImage.Enum_GL_ImagePosition.Center_Middle))

@@ -200,6 +200,26 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
+    Public Sub Job9_BringForward_MovesAdjacentSelectedObjectsUpAsOne()
+        Dim prj = UI.NewProject()
+        UI.Run(Sub()
+                   For x = 0 To 60 Step 30
+                       UI.Main.tool_obj_shape_rectangle.PerformClick()
+                       Click(prj, Pt(prj, x, 0))
+                       Click(prj, Pt(prj, x + 20, 10))
+                       Key(prj, Keys.Escape)
+                       Key(prj, Keys.Escape)
+                   Next
+               End Sub)
+        Dim objs = UI.Run(Function() prj.Project.Objects.ToArray())
+        UI.Run(Sub()
+                   Drag(prj, Pt(prj, -2, -2), Pt(prj, 52, 12), MouseButtons.Left)
+                   UI.Main.tool_styleorder_forward.PerformClick()
+               End Sub)
+        Assert.Equal({objs(2), objs(0), objs(1)}, UI.Run(Function() prj.Project.Objects.ToArray()))
+    End Sub
+
+    <Fact>
     Public Sub Job9_Styles_ApplyToTheSelectedShapeAndText()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
@@ -281,11 +301,13 @@ Public Class DrawingTests
         ' unturned text never reached.
         dialog = AnswerText("Edited")
         UI.Run(Sub()
+                   prj.FormTitleUpdate(False)
                    Click(prj, Pt(prj, 40, 4))
                    Raise(prj.glc, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, Pt(prj, 40, 4).X, Pt(prj, 40, 4).Y, 0))
                End Sub)
         dialog.Wait()
         Assert.Equal("Edited", text.DrawInfo(0).GL_Text.Text)
+        Assert.EndsWith("*", UI.Run(Function() prj.Text))
     End Sub
 
     <Fact>
@@ -326,13 +348,26 @@ Public Class DrawingTests
                    Click(prj, Pt(prj, -30, 0))
                End Sub)
         dialog.Wait()
-        Dim img = UI.Run(Function() prj.Project.Objects.Last.DrawInfo(0).XYWHR(0))
+        Dim image = UI.Run(Function() prj.Project.Objects.Last)
+        Dim img = image.DrawInfo(0).XYWHR(0)
         UI.Run(Sub()
+                   prj.FormTitleUpdate(False)
                    Key(prj, Keys.S)
                    Key(prj, Keys.S)
                    Key(prj, Keys.A)
                End Sub)
         Assert.Equal(0.9F, img.Opacity, 3)
+        Assert.EndsWith("*", UI.Run(Function() prj.Text))
+
+        ' Rotated and flipped, the 4 x 2 mm image turns about its own corner at -30, 0.
+        UI.Run(Sub()
+                   Key(prj, Keys.Escape)
+                   Key(prj, Keys.Escape)
+                   Click(prj, Pt(prj, -28, 1))
+                   m.tool_stylerotate_ccw.PerformClick()
+                   m.tool_styleflip_h.PerformClick()
+               End Sub)
+        Assert.True(New RectangleF(-34.5F, -4.5F, 9, 9).Contains(UI.Run(Function() image.GetArea(True, False, False))))
     End Sub
 
     <Fact>
@@ -349,6 +384,14 @@ Public Class DrawingTests
             Dim r = info.XYWHR(0)
             Assert.Equal({-30.5F, -43.0F, 61.0F, 86.0F}, {r.X1, r.Y1, r.Width, r.Height})
         Next
+
+        ' The wire connector's stand-in is an ellipse of radius 5 centred on XY.
+        Dim conn = UI.Run(Function()
+                              m.tool_obj2d_mounting_accwireconn.PerformClick()
+                              Return prj.Project.NewObject.DrawInfo(0)
+                          End Function)
+        Assert.Equal(Enum_DrawInfoPrimitive.Ellipse, conn.Primitive)
+        Assert.Equal({0F, 0F, 5.0F, 5.0F}, {conn.XYWHR(0).X1, conn.XYWHR(0).Y1, conn.XYWHR(0).RadiusX, conn.XYWHR(0).RadiusY})
 
         For Each b In {m.tool_obj_mounting_dinraild_modcont_2p2nc, m.tool_obj_mounting_dinraild_modcont_4p4no, m.tool_obj_mounting_dinraild_modcont_4p3no1nc}
             Dim obj = UI.Run(Function()

@@ -73,8 +73,9 @@ Public Class PdfTests
                    prj.Project.FullPath = file
                End Sub)
 
-        ' File > Export to PDF, and No to "Do you want to open the PDF file?".
-        Dim openBox = UI.AnswerMessageBox(DialogResult.No)
+        ' File > Export to PDF, and Yes to "Do you want to open the PDF file?": xdg-open takes it
+        ' (with no viewer installed it fails in its own process) and the program goes on.
+        Dim openBox = UI.AnswerMessageBox(DialogResult.Yes)
         UI.Run(Sub() UI.Main.mnu_file_project_exportpdf.PerformClick())
         openBox.Wait()
 
