@@ -507,8 +507,8 @@ Public Class frm_project
             GL.PushMatrix()
 
             ' Text and images pivot on DrawInfo(0).XYWHR(0), so a rotated or flipped one needs at
-            ' least one draw entry holding one point. While it is being placed as NewObject it pivots on XY
-            ' instead.
+            ' least one draw entry holding one point. While it is being placed as NewObject it
+            ' pivots on XY instead.
             If (obj.IsText OrElse obj.IsImage) AndAlso obj IsNot Project.NewObject Then
                 GL.Translate((obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * 10, (obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * 10, 0)
             Else
