@@ -89,6 +89,7 @@ Public Class clsGLText
         textbitmap.UnlockBits(bmp_data)
         ' Only the 100 percent size is kept.
         Me.TextSize = New Size(textbitmap.Width, textbitmap.Height)
+        textbitmap.Dispose()
 
         'reload original by zoom bigger than 100%
         textbitmap = ToolText_GetBitmap(Text, style_color, style_text, 400)
