@@ -288,7 +288,7 @@ Public Class clsObject
             Case Enum_ObjType.Shape_LineLoop
                 Select Case edit_index
                     Case 0
-                        If (Me.DrawInfo(0).XYWHR(0).X1 + x_mm = Me.DrawInfo(0).XYWHR(Me.ShapeEdit_Points.Count - 1).X1 AndAlso Me.DrawInfo(0).XYWHR(0).Y1 + y_mm = Me.DrawInfo(0).XYWHR(Me.ShapeEdit_Points.Count - 1).Y1) AndAlso (Me.DrawInfo(0).XYWHR(0).X1 + x_mm = Me.DrawInfo(0).XYWHR(1).X1 AndAlso Me.DrawInfo(0).XYWHR(0).Y1 + y_mm = Me.DrawInfo(0).XYWHR(1).Y1) Then Exit Sub
+                        If (Me.DrawInfo(0).XYWHR(0).X1 + x_mm = Me.DrawInfo(0).XYWHR(Me.ShapeEdit_Points.Count - 1).X1 AndAlso Me.DrawInfo(0).XYWHR(0).Y1 + y_mm = Me.DrawInfo(0).XYWHR(Me.ShapeEdit_Points.Count - 1).Y1) OrElse (Me.DrawInfo(0).XYWHR(0).X1 + x_mm = Me.DrawInfo(0).XYWHR(1).X1 AndAlso Me.DrawInfo(0).XYWHR(0).Y1 + y_mm = Me.DrawInfo(0).XYWHR(1).Y1) Then Exit Sub
 
                         ShapeEdit_Points(0) = New PointF(ShapeEdit_Points(0).X + x_mm, ShapeEdit_Points(0).Y + y_mm)
                         Me.DrawInfo(0).XYWHR(0).X1 += x_mm
@@ -296,7 +296,7 @@ Public Class clsObject
                     ' This Case expression is evaluated at run time. Case 0 is tested first, so
                     ' this branch takes the last index only when that index is not 0.
                     Case ShapeEdit_Points.Count - 1
-                        If Me.DrawInfo(0).XYWHR(edit_index).X1 + x_mm = Me.DrawInfo(0).XYWHR(edit_index - 1).X1 AndAlso Me.DrawInfo(0).XYWHR(edit_index).Y1 + y_mm = Me.DrawInfo(0).XYWHR(edit_index - 1).Y1 AndAlso Me.DrawInfo(0).XYWHR(edit_index).X1 + x_mm = Me.DrawInfo(0).XYWHR(0).X1 AndAlso Me.DrawInfo(0).XYWHR(edit_index).Y1 + y_mm = Me.DrawInfo(0).XYWHR(0).Y1 Then Exit Sub
+                        If Me.DrawInfo(0).XYWHR(edit_index).X1 + x_mm = Me.DrawInfo(0).XYWHR(edit_index - 1).X1 AndAlso Me.DrawInfo(0).XYWHR(edit_index).Y1 + y_mm = Me.DrawInfo(0).XYWHR(edit_index - 1).Y1 OrElse Me.DrawInfo(0).XYWHR(edit_index).X1 + x_mm = Me.DrawInfo(0).XYWHR(0).X1 AndAlso Me.DrawInfo(0).XYWHR(edit_index).Y1 + y_mm = Me.DrawInfo(0).XYWHR(0).Y1 Then Exit Sub
 
                         ShapeEdit_Points(edit_index) = New PointF(ShapeEdit_Points(edit_index).X + x_mm, ShapeEdit_Points(edit_index).Y + y_mm)
                         Me.DrawInfo(0).XYWHR(edit_index).X1 += x_mm
