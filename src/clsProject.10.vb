@@ -28,9 +28,14 @@ Partial Public Class clsProject
 
 #Region "XML"
 
+    ' Set by SetXML when the file format version is not accepted.
+    Private xml_rejected As Boolean = False
+
     Public Sub Open(full_path As String)
+        Dim previous_path As String = FullPath
         FullPath = full_path
         SetXML()
+        If xml_rejected Then FullPath = previous_path
     End Sub
 
     Public Function Save() As Boolean
@@ -146,6 +151,7 @@ Partial Public Class clsProject
 
     Private Sub SetXML()
 
+        xml_rejected = False
         Dim xml_doc As New XmlDocument
         xml_doc.Load(FullPath)
 
@@ -154,6 +160,7 @@ Partial Public Class clsProject
         ' rejected file leaves the project unchanged.
         If root.GetAttribute("DocVersion") <> "1.0" Then
             MessageBox.Show("This project cannot be opened because its file format is not supported by the current version of the software.", "ValleTro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            xml_rejected = True
             Exit Sub
         End If
 
