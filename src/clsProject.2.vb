@@ -278,9 +278,12 @@ Partial Public Class clsProject
                 End If
 
             Else
-                ' 5T and CrossRefOut5T are compared against the whole group regardless of type. If
-                ' "X" is on a 1T and a 5T, only the 5T object is reported.
-                If oGroup.Count(Function(x) x.DrawID.Name = o.DrawID.Name) > 1 Then
+                ' 5T and CrossRefOut5T share one name space. If "X" is on a 1T and a 5T, neither
+                ' object is reported.
+                If oGroup.Count(Function(x) x.DrawID.Name = o.DrawID.Name AndAlso
+                                            (x.Type = Enum_ObjType.Wiring_PowerLineOutgoing5T OrElse
+                                             x.Type = Enum_ObjType.Mounting_PowerLineOutgoing5T OrElse
+                                             x.Type = Enum_ObjType.Mounting2D_CrossRefOut5T)) > 1 Then
                     check = True
                 End If
             End If
