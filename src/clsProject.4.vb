@@ -387,7 +387,7 @@ Partial Public Class clsProject
                                 found = True
                             End If
                         Next
-                    ElseIf SimuTool_ObjSimuCategory(obj) = Enum_ObjSimuCategory.Mounting_PowerLine Then
+                    ElseIf SimuTool_ObjSimuCategory(pl) = Enum_ObjSimuCategory.Mounting_PowerLine Then
                         For n2 = 0 To 1
                             If xy.X = pl.XY.X + pl.DrawNode(n2).XY.X AndAlso
                                     xy.Y = pl.XY.Y + pl.DrawNode(n2).XY.Y Then
