@@ -117,6 +117,7 @@ Partial Public Class clsProject
                 Case mdl_Object.Enum_ObjType.Wiring_CoilOffDelay
                     If SimuTool_NodePower_ValidForActivationMono(obj, 1, 2) = True Then
                         obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1
+                        obj.FTimers(0).Stop()
                         SimuTool_State_Update_Aux_ByObj(obj)
 
                     ElseIf obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1 OrElse obj.FTimers(0).Elapsed = True Then
@@ -133,12 +134,13 @@ Partial Public Class clsProject
                         End If
                     End If
 
-                ' Timer 0 delays pull-in and timer 1 delays drop-out. Both are stopped only when
-                ' the drop-out delay has finished, and aux contacts switch at the end of each
-                ' delay.
+                ' Timer 0 delays pull-in and timer 1 delays drop-out. Power stops timer 1, both are
+                ' stopped when the drop-out delay has finished, and aux contacts switch at the end
+                ' of each delay.
                 Case mdl_Object.Enum_ObjType.Wiring_CoilOnOffDelay
                     If SimuTool_NodePower_ValidForActivationMono(obj, 1, 2) = True Then
                         obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1
+                        obj.FTimers(1).Stop()
                         If obj.FTimers(0).Elapsed = False Then
                             obj.FTimers(0).Start()
                         Else
@@ -301,6 +303,9 @@ Partial Public Class clsProject
                         ElseIf obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1 AndAlso obj.FTimers(0).Elapsed = True Then
                             obj.FTimers(0).Stop()
                             obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State2
+                        ElseIf obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State3 Then
+                            obj.FTimers(0).Stop()
+                            obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State2
                         End If
                     Else
                         If obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State2 Then
@@ -326,6 +331,9 @@ Partial Public Class clsProject
                             obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1
                         ElseIf obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State1 AndAlso obj.FTimers(0).Elapsed = True Then
                             obj.FTimers(0).Stop()
+                            obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State2
+                        ElseIf obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State3 Then
+                            obj.FTimers(1).Stop()
                             obj.DrawInfoState = mdlDrawInfo.Enum_DrawInfoState.State2
                         End If
                     Else
