@@ -203,7 +203,7 @@ Public Class clsSheet
                 If Binding = Enum_SheetBinding.Left Then
                     ' On A4 portrait the block starts at W-190 = 20, exactly the inner frame's
                     ' left edge, so it spans the full inner width. Here the W-100 divider ends at
-                    ' H-15 rather than H-10.
+                    ' H-10, as in the other layouts.
                     objSheet.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = Enum_DrawInfoPrimitive.Line, .XYWHR = New List(Of clsDrawInfoXYWHR) From {
                                           New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 190, .Y1 = XY.Y + GetSize().Height - 40, .X2 = XY.X + GetSize().Width - 10, .Y2 = XY.Y + GetSize().Height - 40},
                                           New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 190, .Y1 = XY.Y + GetSize().Height - 30, .X2 = XY.X + GetSize().Width - 10, .Y2 = XY.Y + GetSize().Height - 30},
@@ -212,7 +212,7 @@ Public Class clsSheet
                                           New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 54, .Y1 = XY.Y + GetSize().Height - 20, .X2 = XY.X + GetSize().Width - 54, .Y2 = XY.Y + GetSize().Height - 10},
                                           New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 30, .Y1 = XY.Y + GetSize().Height - 20, .X2 = XY.X + GetSize().Width - 30, .Y2 = XY.Y + GetSize().Height - 10},
                                           New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 190, .Y1 = XY.Y + GetSize().Height - 40, .X2 = XY.X + GetSize().Width - 190, .Y2 = XY.Y + GetSize().Height - 10},
-                                          New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 100, .Y1 = XY.Y + GetSize().Height - 30, .X2 = XY.X + GetSize().Width - 100, .Y2 = XY.Y + GetSize().Height - 15}
+                                          New clsDrawInfoXYWHR() With {.X1 = XY.X + GetSize().Width - 100, .Y1 = XY.Y + GetSize().Height - 30, .X2 = XY.X + GetSize().Width - 100, .Y2 = XY.Y + GetSize().Height - 10}
                                           }, .StyleColor = style_color_tb_border, .StyleShape = style_shape})
 
                 Else '...Top
