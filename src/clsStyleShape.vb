@@ -135,7 +135,7 @@ Public Class clsStyleShape
 
     Public Sub SetBorderSize(ByVal border_size As String)
         Dim value As Enum_StyleShape_BorderSize = Enum_StyleShape_BorderSize.Px1
-        BorderSizeValues.TryGetValue(border_size, value)
+        If Not BorderSizeValues.TryGetValue(border_size, value) Then value = Enum_StyleShape_BorderSize.Px1
         BorderSize = value
     End Sub
 
