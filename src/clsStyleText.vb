@@ -281,7 +281,7 @@ Public Class clsStyleText
     ''' </summary>
     Public Sub SetFontSize(ByVal font_size As String)
         Dim result As Enum_StyleText_FontSize = Enum_StyleText_FontSize.Pt12
-        FontSizeValues.TryGetValue(font_size, result)
+        If Not FontSizeValues.TryGetValue(font_size, result) Then result = Enum_StyleText_FontSize.Pt12
         FontSize = result
     End Sub
 
