@@ -12,12 +12,16 @@ Public Class custom_renderer_tool_obj
         ' Base is not called, so unselected items get no background from this renderer.
         If item.Selected Then
             ' Change the background color (light blue).
-            g.FillRectangle(New SolidBrush(Color.FromArgb(192, 220, 243)), _
-                            2, 1, item.Width - 4, item.Height - 2)
+            Using fillBrush As New SolidBrush(Color.FromArgb(192, 220, 243))
+                g.FillRectangle(fillBrush, _
+                                2, 1, item.Width - 4, item.Height - 2)
+            End Using
 
             ' Add a border to the selected item.
-            g.DrawRectangle(New Pen(Color.FromArgb(0, 120, 215)), _
-                            2, 1, item.Width - 4, item.Height - 2)
+            Using borderPen As New Pen(Color.FromArgb(0, 120, 215))
+                g.DrawRectangle(borderPen, _
+                                2, 1, item.Width - 4, item.Height - 2)
+            End Using
         End If
     End Sub
 
