@@ -452,8 +452,8 @@ Partial Public Class frm_main
     End Sub
 
     ''' <summary>
-    ''' Same precondition as above. The counts fill the menu text, for example "Simulation Log (I:3
-    ''' - W:1 - E:0)".
+    ''' Does nothing when no project window is active, as when a queued update runs after the last
+    ''' one closed. The counts fill the menu text, for example "Simulation Log (I:3 - W:1 - E:0)".
     ''' </summary>
     Public Sub ToolProject_SimuLog_FormUpdate()
 
@@ -461,6 +461,7 @@ Partial Public Class frm_main
         ' toolbar and the log window on the form's thread and returns before it runs.
         If InvokeRequired Then BeginInvoke(Sub() ToolProject_SimuLog_FormUpdate()) : Return
         Dim prj = GetCurrentProject
+        If prj Is Nothing Then Return
         tool_project_runlog.Text = "Simulation Log (I:" & prj.Project.SimuLog_InfoCount.ToString & " - W:" & prj.Project.SimuLog_WarningCount.ToString & " - E:" & prj.Project.SimuLog_ErrorCount.ToString & ")"
 
         ' The log window is looked up in OpenForms rather than through its default instance, so a
