@@ -330,7 +330,7 @@ Public Class frm_obj_properties
                     mdl_Object.Enum_ObjType.Mounting2D_DINDevTimerPulseOnRelay1Mt1, _
                     mdl_Object.Enum_ObjType.Mounting2D_DINDevTimerFlasherOn1Mt1, mdl_Object.Enum_ObjType.Mounting2D_DINDevTimerFlasherOff1Mt1
                     '-> 1 Timer
-                    If CType(txt_timer0.Text, Long) = 0 OrElse CType(txt_timer0.Text, Long) > TimeMax Then
+                    If CType(txt_timer0.Text, Long) <= 0 OrElse CType(txt_timer0.Text, Long) > TimeMax Then
                         Msg = Msg & "Time must be between 1 ms and 3,600,000 ms (1 hour).|"
                         CanContinue = False
                     End If
@@ -341,8 +341,8 @@ Public Class frm_obj_properties
                     mdl_Object.Enum_ObjType.Mounting2D_DINDevTimerOnOffDelay1Mt2, _
                     mdl_Object.Enum_ObjType.Mounting2D_DINDevTimerStarDelta1Mt1
                     '-> 2 Timers
-                    If CType(txt_timer0.Text, Long) = 0 OrElse CType(txt_timer0.Text, Long) > TimeMax _
-                        OrElse CType(txt_timer1.Text, Long) = 0 OrElse CType(txt_timer1.Text, Long) > TimeMax Then
+                    If CType(txt_timer0.Text, Long) <= 0 OrElse CType(txt_timer0.Text, Long) > TimeMax _
+                        OrElse CType(txt_timer1.Text, Long) <= 0 OrElse CType(txt_timer1.Text, Long) > TimeMax Then
                         Msg = Msg & "Time must be between 1 ms and 3,600,000 ms (1 hour).|"
                         CanContinue = False
                     End If
