@@ -120,6 +120,9 @@ Public Class frm_project
             ElseIf oMessageBoxWarning = Windows.Forms.DialogResult.Cancel Then
                 ' Cancel keeps the window open.
                 e.Cancel = True
+            Else
+                MouseCursor_HideShow(True)
+                MainForm.ToolProject_Reset() 'Important if the Project is currently Running
             End If
         Else
             MainForm.ToolProject_Reset() 'Important if the Project is currently Running
