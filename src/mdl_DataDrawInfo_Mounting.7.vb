@@ -320,7 +320,7 @@ Partial Module mdl_DataDrawInfo_Mounting
         obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State0,
             .Primitive = Enum_DrawInfoPrimitive.ArcClosed,
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
-                New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = 0, .RadiusX = 10, .RadiusY = 10, .ArcStart = 180 - 18, .ArcSize = 360 - 116}
+                New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = 0, .RadiusX = 10, .RadiusY = 10, .ArcStart = 180 - 18, .ArcSize = 360 - 144}
             },
             .StyleColor = New clsStyleColor(Color.Black, CCGrey90),
             .StyleShape = New clsStyleShape()
@@ -329,7 +329,7 @@ Partial Module mdl_DataDrawInfo_Mounting
         obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.State1,
             .Primitive = Enum_DrawInfoPrimitive.ArcClosed,
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {
-                New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = 0, .RadiusX = 10, .RadiusY = 10, .ArcStart = 180 - 18, .ArcSize = 360 - 116}
+                New clsDrawInfoXYWHR With {.X1 = 0, .Y1 = 0, .RadiusX = 10, .RadiusY = 10, .ArcStart = 180 - 18, .ArcSize = 360 - 144}
             },
             .StyleColor = New clsStyleColor(Color.Black, Color.Khaki),
             .StyleShape = New clsStyleShape()
