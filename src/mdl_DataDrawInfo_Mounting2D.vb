@@ -127,7 +127,7 @@ Partial Module mdl_DataDrawInfo_Mounting2D
     End Sub
 
     Public Sub SetDrawInfo_Mounting2D_WallDevDPST(ByVal obj As clsObject)
-        bmp = ToolFile_LoadDRes("WallWiringDPDT.png")
+        bmp = ToolFile_LoadDRes("WallWiringDPST.png")
         obj.DrawInfo.Add(New clsDrawInfo With {.State = Enum_DrawInfoState.Always, .Primitive = If(bmp IsNot Nothing, Enum_DrawInfoPrimitive.Image, Enum_DrawInfoPrimitive.Rectangle),
             .XYWHR = New List(Of clsDrawInfoXYWHR) From {New clsDrawInfoXYWHR With {.X1 = If(bmp IsNot Nothing, 0, -6.5),
                                                                                                .Y1 = If(bmp IsNot Nothing, 0, -14), .Width = 13, .Height = 28, .Opacity = 1}},
