@@ -73,9 +73,8 @@ Module mdl_tool_gl
 
     Private Function IsConvex(ByVal p0 As PointF, ByVal p1 As PointF, ByVal p2 As PointF, ByVal isCCW As Boolean) As Boolean
 
-        ' CInt rounds the cross product, so a value such as 0.4 becomes 0 and the corner counts as
-        ' not convex. Values beyond the Integer range throw an OverflowException.
-        Dim cross As Integer = CInt((p1.X - p0.X) * (p2.Y - p0.Y) - (p1.Y - p0.Y) * (p2.X - p0.X))
+        ' The cross product is kept unrounded, so a small value such as 0.4 keeps its sign.
+        Dim cross As Double = (CDbl(p1.X) - p0.X) * (CDbl(p2.Y) - p0.Y) - (CDbl(p1.Y) - p0.Y) * (CDbl(p2.X) - p0.X)
 
         If isCCW Then
             Return cross < 0
