@@ -38,7 +38,9 @@ Module mdl_tool_text
             ' The background is filled only when FillColor is fully opaque; otherwise it stays
             ' transparent.
             If style_color.FillColor.A = 255 Then
-                g.FillRectangle(New SolidBrush(style_color.FillColor), New Rectangle(0, 0, CInt(text_size.Width), CInt(text_size.Height)))
+                Using fill_brush As New SolidBrush(style_color.FillColor)
+                    g.FillRectangle(fill_brush, New Rectangle(0, 0, CInt(text_size.Width), CInt(text_size.Height)))
+                End Using
             End If
 
             Dim string_format As New StringFormat()
@@ -56,7 +58,12 @@ Module mdl_tool_text
             ' The text is drawn in BorderColor.
             g.DrawString(text, text_font, text_brush, New RectangleF(0, 0, text_size.Width, text_size.Height), string_format)
 
+            string_format.Dispose()
+
         End Using
+
+        text_brush.Dispose()
+        text_font.Dispose()
 
         Return bmp
 
@@ -66,10 +73,9 @@ Module mdl_tool_text
 
         ' Measures with the main form's Graphics, so the size follows that form's display
         ' settings.
-        Dim g As Graphics = frm_main.CreateGraphics()
-        Dim text_font As Font = ToolText_BuildFont(style_text, zoom)
-
-        Return g.MeasureString(text, text_font)
+        Using g As Graphics = frm_main.CreateGraphics(), text_font As Font = ToolText_BuildFont(style_text, zoom)
+            Return g.MeasureString(text, text_font)
+        End Using
 
     End Function
 
