@@ -116,7 +116,20 @@ Public Class ProjectFileTests
         Assert.Equal(UI.Run(Function() prj.Zoom), UI.Run(Function() opened.Zoom))
         Assert.Equal(file, UI.Run(Function() opened.Text))
         Assert.Empty(UI.Errors)
+
+        ' A file of another format version is refused, and its window keeps no path that Save would overwrite.
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("DocVersion=""1.0""", "DocVersion=""9.9"""))
+        Dim refused = UI.AnswerMessageBox(DialogResult.OK)
+        UI.Run(Sub() UI.Main.ProjectNew("", clsSheet.Enum_SheetFormat.A4, clsSheet.Enum_SheetOrientation.Landscape, clsSheet.Enum_SheetBinding.Left, file))
+        refused.Wait()
+        Dim other = UI.Run(Function() UI.Main.MdiChildren.OfType(Of frm_project)().Last())
+        For i = 1 To 100
+            If UI.Run(Function() other.Project.FullPath) = "" Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Assert.Equal("", UI.Run(Function() other.Project.FullPath))
         UI.Run(Sub()
+                   other.Close()
                    opened.Close()
                    prj.Close()
                End Sub)

@@ -167,7 +167,7 @@ Public Class SimulationTests
     <Fact>
     Public Sub Rules_CoilDrivesItsNamedContact_PushButtonHeld_OnDelayWaits_StarMotor()
         Dim prj = UI.NewProject()
-        Dim push As clsObject = Nothing, contactLamp As clsObject = Nothing, timerLamp As clsObject = Nothing
+        Dim push As clsObject = Nothing, contactLamp As clsObject = Nothing, timerLamp As clsObject = Nothing, offLamp As clsObject = Nothing
         UI.Run(Sub()
                    Supply(prj)
                    push = Column(prj, 10, T.Wiring_PushButtonNO, "S1", T.Wiring_CoilStandard, "K1")(0)
@@ -175,6 +175,10 @@ Public Class SimulationTests
                    Dim timer = Column(prj, 30, T.Wiring_SwitchSPST, "S2", T.Wiring_CoilOnDelay, "KT1")(1)
                    timer.FTimers(0).Interval = 300
                    timerLamp = Column(prj, 40, T.Wiring_AuxContactNOOnDelay, "KT1", T.Wiring_SignalingLampWhite, "H2")(1)
+                   Wire(prj, T.Wiring_PowerLineL, -2.5, 0, -20, 0)
+                   Wire(prj, T.Wiring_PowerLineN, 5, 60, -20, 60)
+                   Column(prj, -10, T.Wiring_SwitchSPST, "S4", T.Wiring_CoilOffDelay, "KT2")(1).FTimers(0).Interval = 200
+                   offLamp = Column(prj, -20, T.Wiring_AuxContactNOOffDelay, "KT2", T.Wiring_SignalingLampBlue, "H3")(1)
                End Sub)
         Run(prj)
 
@@ -193,6 +197,18 @@ Public Class SimulationTests
         UI.Run(Sub() Click(prj, 30, 10))
         Assert.True(WaitFor(Function() timerLamp.DrawInfoState = S.State1))
         Assert.True(sw.ElapsedMilliseconds >= 300, "the on-delay contact closed after " & sw.ElapsedMilliseconds & " ms")
+
+        ' Power back during the off delay, held past it, then off again: the whole delay runs anew.
+        UI.Run(Sub() Click(prj, -10, 10))
+        Assert.True(WaitFor(Function() offLamp.DrawInfoState = S.State1))
+        UI.Run(Sub() Click(prj, -10, 10))
+        Thread.Sleep(100)
+        UI.Run(Sub() Click(prj, -10, 10))
+        Thread.Sleep(600)
+        UI.Run(Sub() Click(prj, -10, 10))
+        Thread.Sleep(100)
+        Assert.Equal(S.State1, offLamp.DrawInfoState)
+        Assert.True(WaitFor(Function() offLamp.DrawInfoState = S.State0))
         [Stop](prj)
 
         ' A six-terminal motor fed on 1-3 runs once a contact ties 4-6 together (star).
@@ -275,6 +291,9 @@ Public Class SimulationTests
         UI.Run(Sub()
                    Supply(prj)
                    Column(prj, 10, T.Wiring_AuxContactNO, "K5", T.Wiring_SignalingLampRed, "H1")
+                   ' Outgoing names are unique per terminal count, so a 1T and a 5T may share one.
+                   Place(prj, T.Wiring_PowerLineOutgoing1T, 60, 30, "X")
+                   Place(prj, T.Wiring_PowerLineOutgoing5T, 80, 30, "X")
                End Sub)
         Run(prj)
         Assert.True(prj.Project.Running)
