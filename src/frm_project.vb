@@ -403,11 +403,11 @@ Public Class frm_project
                 If sheet.Orientation = clsSheet.Enum_SheetOrientation.Portrait Then
                     'A4P
                     If sheet.Binding <> clsSheet.Enum_SheetBinding.Left Then
-                        For I As Integer = 2 To (sheet.GetSize.Width - 20) * 10 / 25 'Points
-                            For II As Integer = 2 To (sheet.GetSize.Height - 30) * 10 / 25 'Points
+                        For I As Integer = 2 To (sheet.GetSize.Width - 20) * PxInMm / 25 'Points
+                            For II As Integer = 2 To (sheet.GetSize.Height - 30) * PxInMm / 25 'Points
                                 GL.Vertex2(
-                                    (sheet.XY.X + 10) * 10 + ((I - 1) * 10) * 2.5F,
-                                    (sheet.XY.Y + 20) * 10 + ((II - 1) * 10) * 2.5F
+                                    (sheet.XY.X + 10) * PxInMm + ((I - 1) * PxInMm) * 2.5F,
+                                    (sheet.XY.Y + 20) * PxInMm + ((II - 1) * PxInMm) * 2.5F
                                 )
                             Next II
                         Next I
@@ -417,11 +417,11 @@ Public Class frm_project
                     If sheet.Binding = clsSheet.Enum_SheetBinding.Left Then
                         ' With left binding the wider margin moves to the left: x runs from 22.5
                         ' mm to width - 12.5 mm, and y from 12.5 mm to height - 12.5 mm.
-                        For I As Integer = 2 To (sheet.GetSize.Width - 30) * 10 / 25 'Points
-                            For II As Integer = 2 To (sheet.GetSize.Height - 20) * 10 / 25 'Points
+                        For I As Integer = 2 To (sheet.GetSize.Width - 30) * PxInMm / 25 'Points
+                            For II As Integer = 2 To (sheet.GetSize.Height - 20) * PxInMm / 25 'Points
                                 GL.Vertex2(
-                                    (sheet.XY.X + 20) * 10 + ((I - 1) * 10) * 2.5F,
-                                    (sheet.XY.Y + 10) * 10 + ((II - 1) * 10) * 2.5F
+                                    (sheet.XY.X + 20) * PxInMm + ((I - 1) * PxInMm) * 2.5F,
+                                    (sheet.XY.Y + 10) * PxInMm + ((II - 1) * PxInMm) * 2.5F
                                 )
                             Next II
                         Next I
@@ -431,11 +431,11 @@ Public Class frm_project
                 'A3
                 If sheet.Orientation = clsSheet.Enum_SheetOrientation.Portrait Then
                     If sheet.Binding = clsSheet.Enum_SheetBinding.Left Then
-                        For I As Integer = 2 To (sheet.GetSize.Width - 30) * 10 / 25 'Points
-                            For II As Integer = 2 To (sheet.GetSize.Height - 20) * 10 / 25 'Points
+                        For I As Integer = 2 To (sheet.GetSize.Width - 30) * PxInMm / 25 'Points
+                            For II As Integer = 2 To (sheet.GetSize.Height - 20) * PxInMm / 25 'Points
                                 GL.Vertex2(
-                                    (sheet.XY.X + 20) * 10 + ((I - 1) * 10) * 2.5F,
-                                    (sheet.XY.Y + 10) * 10 + ((II - 1) * 10) * 2.5F
+                                    (sheet.XY.X + 20) * PxInMm + ((I - 1) * PxInMm) * 2.5F,
+                                    (sheet.XY.Y + 10) * PxInMm + ((II - 1) * PxInMm) * 2.5F
                                 )
                             Next II
                         Next I
@@ -470,15 +470,15 @@ Public Class frm_project
                 GL.Begin(PrimitiveType.Lines)
                 ' Converts the control edges to world units. Example: width 800, ShiftGL.X 0 and
                 ' Zoom 200 put the left edge at -200.
-                GL.Vertex2(((-glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * 10)
+                GL.Vertex2(((-glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
                 ' The lines stop short of NewObjectSelArea, leaving a gap over the fixed object.
-                GL.Vertex2((Project.MouseInfo_Move.C_GLmm.X + Project.NewObjectSelArea.X) * 10, Project.MouseInfo_Move.C_GLmm.Y * 10)
-                GL.Vertex2((Project.MouseInfo_Move.C_GLmm.X + Project.NewObjectSelArea.X + Project.NewObjectSelArea.Width) * 10, Project.MouseInfo_Move.C_GLmm.Y * 10)
-                GL.Vertex2(((glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * 10)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, ((-glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, (Project.MouseInfo_Move.C_GLmm.Y + Project.NewObjectSelArea.Y) * 10)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, (Project.MouseInfo_Move.C_GLmm.Y + Project.NewObjectSelArea.Y + Project.NewObjectSelArea.Height) * 10)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, ((glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
+                GL.Vertex2((Project.MouseInfo_Move.C_GLmm.X + Project.NewObjectSelArea.X) * PxInMm, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
+                GL.Vertex2((Project.MouseInfo_Move.C_GLmm.X + Project.NewObjectSelArea.X + Project.NewObjectSelArea.Width) * PxInMm, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
+                GL.Vertex2(((glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, ((-glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, (Project.MouseInfo_Move.C_GLmm.Y + Project.NewObjectSelArea.Y) * PxInMm)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, (Project.MouseInfo_Move.C_GLmm.Y + Project.NewObjectSelArea.Y + Project.NewObjectSelArea.Height) * PxInMm)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, ((glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
                 GL.End()
             Else
                 GL.LineWidth(1)
@@ -486,10 +486,10 @@ Public Class frm_project
                 GL.Color4(If(Project.NewObject Is Nothing, StyleColor_Axes.BorderColor, StyleColor_AxesNewObj.BorderColor))
 
                 GL.Begin(PrimitiveType.Lines)
-                GL.Vertex2(((-glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * 10)
-                GL.Vertex2(((glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * 10)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, ((-glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
-                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * 10, ((glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
+                GL.Vertex2(((-glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
+                GL.Vertex2(((glc.Width / 2) - ShiftGL.X) * 100 / Zoom, Project.MouseInfo_Move.C_GLmm.Y * PxInMm)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, ((-glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
+                GL.Vertex2(Project.MouseInfo_Move.C_GLmm.X * PxInMm, ((glc.Height / 2) - ShiftGL.Y) * 100 / Zoom)
                 GL.End()
             End If
         End If
@@ -513,9 +513,9 @@ Public Class frm_project
             ' least one draw entry holding one point. While it is being placed as NewObject it
             ' pivots on XY instead.
             If (obj.IsText OrElse obj.IsImage) AndAlso obj IsNot Project.NewObject Then
-                GL.Translate((obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * 10, (obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * 10, 0)
+                GL.Translate((obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * PxInMm, (obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * PxInMm, 0)
             Else
-                GL.Translate(obj.XY.X * 10, obj.XY.Y * 10, 0)
+                GL.Translate(obj.XY.X * PxInMm, obj.XY.Y * PxInMm, 0)
             End If
 
             If obj.FlippedHorizontally OrElse obj.FlippedVertically Then
@@ -528,9 +528,9 @@ Public Class frm_project
             End If
 
             If (obj.IsText OrElse obj.IsImage) AndAlso obj IsNot Project.NewObject Then
-                GL.Translate(-(obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * 10, -(obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * 10, 0)
+                GL.Translate(-(obj.XY.X + obj.DrawInfo.Item(0).XYWHR.Item(0).X1) * PxInMm, -(obj.XY.Y + obj.DrawInfo.Item(0).XYWHR.Item(0).Y1) * PxInMm, 0)
             Else
-                GL.Translate(-obj.XY.X * 10, -obj.XY.Y * 10, 0)
+                GL.Translate(-obj.XY.X * PxInMm, -obj.XY.Y * PxInMm, 0)
             End If
 
             is_transformated = True
@@ -778,8 +778,8 @@ Public Class frm_project
 
         GL.Color4(style_color.BorderColor)
         GL.Begin(PrimitiveType.Lines)
-        GL.Vertex2(startX_mm * 10, startY_mm * 10)
-        GL.Vertex2(endX_mm * 10, endY_mm * 10)
+        GL.Vertex2(startX_mm * PxInMm, startY_mm * PxInMm)
+        GL.Vertex2(endX_mm * PxInMm, endY_mm * PxInMm)
         GL.End()
 
         GLBorderStyleSetEnd(style_shape)
@@ -796,7 +796,7 @@ Public Class frm_project
 
             GL.Begin(PrimitiveType.Triangles)
             For Each index In pt_indices
-                GL.Vertex2(pt_vertices(index).X * 10, pt_vertices(index).Y * 10)
+                GL.Vertex2(pt_vertices(index).X * PxInMm, pt_vertices(index).Y * PxInMm)
             Next
             GL.End()
         End If
@@ -813,7 +813,7 @@ Public Class frm_project
 
             GL.Begin(PrimitiveType.LineLoop)
             For Each pt_point In pt_vertices
-                GL.Vertex2(pt_point.X * 10, pt_point.Y * 10)
+                GL.Vertex2(pt_point.X * PxInMm, pt_point.Y * PxInMm)
             Next
             GL.End()
 
@@ -830,10 +830,10 @@ Public Class frm_project
         GL.Color4(style_color.FillColor)
 
         GL.Begin(PrimitiveType.Quads)
-        GL.Vertex2(rt.X * 10, rt.Y * 10)
-        GL.Vertex2((rt.X + rt.Width) * 10, rt.Y * 10)
-        GL.Vertex2((rt.X + rt.Width) * 10, (rt.Y + rt.Height) * 10)
-        GL.Vertex2(rt.X * 10, (rt.Y + rt.Height) * 10)
+        GL.Vertex2(rt.X * PxInMm, rt.Y * PxInMm)
+        GL.Vertex2((rt.X + rt.Width) * PxInMm, rt.Y * PxInMm)
+        GL.Vertex2((rt.X + rt.Width) * PxInMm, (rt.Y + rt.Height) * PxInMm)
+        GL.Vertex2(rt.X * PxInMm, (rt.Y + rt.Height) * PxInMm)
         GL.End()
 
         'BORDER
@@ -842,10 +842,10 @@ Public Class frm_project
         GL.Color4(style_color.BorderColor)
 
         GL.Begin(PrimitiveType.LineLoop)
-        GL.Vertex2(rt.X * 10, rt.Y * 10)
-        GL.Vertex2((rt.X + rt.Width) * 10, rt.Y * 10)
-        GL.Vertex2((rt.X + rt.Width) * 10, (rt.Y + rt.Height) * 10)
-        GL.Vertex2(rt.X * 10, (rt.Y + rt.Height) * 10)
+        GL.Vertex2(rt.X * PxInMm, rt.Y * PxInMm)
+        GL.Vertex2((rt.X + rt.Width) * PxInMm, rt.Y * PxInMm)
+        GL.Vertex2((rt.X + rt.Width) * PxInMm, (rt.Y + rt.Height) * PxInMm)
+        GL.Vertex2(rt.X * PxInMm, (rt.Y + rt.Height) * PxInMm)
         GL.End()
 
     End Sub
@@ -858,10 +858,10 @@ Public Class frm_project
             GL.Color4(style_color.FillColor)
 
             GL.Begin(PrimitiveType.Quads)
-            GL.Vertex2(startX_mm * 10, startY_mm * 10)
-            GL.Vertex2((startX_mm + width_mm) * 10, startY_mm * 10)
-            GL.Vertex2((startX_mm + width_mm) * 10, (startY_mm + height_mm) * 10)
-            GL.Vertex2(startX_mm * 10, (startY_mm + height_mm) * 10)
+            GL.Vertex2(startX_mm * PxInMm, startY_mm * PxInMm)
+            GL.Vertex2((startX_mm + width_mm) * PxInMm, startY_mm * PxInMm)
+            GL.Vertex2((startX_mm + width_mm) * PxInMm, (startY_mm + height_mm) * PxInMm)
+            GL.Vertex2(startX_mm * PxInMm, (startY_mm + height_mm) * PxInMm)
             GL.End()
         End If
 
@@ -877,10 +877,10 @@ Public Class frm_project
 
             'Border
             GL.Begin(PrimitiveType.LineLoop)
-            GL.Vertex2(startX_mm * 10, startY_mm * 10)
-            GL.Vertex2((startX_mm + width_mm) * 10, startY_mm * 10)
-            GL.Vertex2((startX_mm + width_mm) * 10, (startY_mm + height_mm) * 10)
-            GL.Vertex2(startX_mm * 10, (startY_mm + height_mm) * 10)
+            GL.Vertex2(startX_mm * PxInMm, startY_mm * PxInMm)
+            GL.Vertex2((startX_mm + width_mm) * PxInMm, startY_mm * PxInMm)
+            GL.Vertex2((startX_mm + width_mm) * PxInMm, (startY_mm + height_mm) * PxInMm)
+            GL.Vertex2(startX_mm * PxInMm, (startY_mm + height_mm) * PxInMm)
             GL.End()
 
             GLBorderStyleSetEnd(style_shape)
@@ -925,7 +925,7 @@ Public Class frm_project
             ' Polygon filling needs a convex outline, and a rounded rectangle is convex.
             GL.Begin(PrimitiveType.Polygon)
             For Each Point As PointF In roundedRectPoints
-                GL.Vertex2(Point.X * 10, Point.Y * 10)
+                GL.Vertex2(Point.X * PxInMm, Point.Y * PxInMm)
             Next
             GL.End()
         End If
@@ -943,7 +943,7 @@ Public Class frm_project
             'Border
             GL.Begin(PrimitiveType.LineLoop)
             For Each Point As PointF In roundedRectPoints
-                GL.Vertex2(Point.X * 10, Point.Y * 10)
+                GL.Vertex2(Point.X * PxInMm, Point.Y * PxInMm)
             Next
             GL.End()
 
@@ -977,7 +977,7 @@ Public Class frm_project
             GL.Begin(PrimitiveType.TriangleFan)
 
             ' Center
-            GL.Vertex2(centerX_mm * 10, centerY_mm * 10)
+            GL.Vertex2(centerX_mm * PxInMm, centerY_mm * PxInMm)
 
             ' Triangles
             For i As Integer = 0 To segments
@@ -987,7 +987,7 @@ Public Class frm_project
                 Dim x As Double = Math.Cos(angle)
                 Dim y As Double = Math.Sin(angle)
 
-                GL.Vertex2(centerX_mm * 10 + radiusX_mm * 10 * x, centerY_mm * 10 + radiusY_mm * 10 * y)
+                GL.Vertex2(centerX_mm * PxInMm + radiusX_mm * PxInMm * x, centerY_mm * PxInMm + radiusY_mm * PxInMm * y)
             Next
             GL.End()
         End If
@@ -1010,7 +1010,7 @@ Public Class frm_project
                 Dim x As Double = Math.Cos(angle)
                 Dim y As Double = Math.Sin(angle)
 
-                GL.Vertex2(centerX_mm * 10 + radiusX_mm * 10 * x, centerY_mm * 10 + radiusY_mm * 10 * y)
+                GL.Vertex2(centerX_mm * PxInMm + radiusX_mm * PxInMm * x, centerY_mm * PxInMm + radiusY_mm * PxInMm * y)
             Next
             GL.End()
 
@@ -1035,7 +1035,7 @@ Public Class frm_project
             ' fan starts at the first rim point and fills the area between arc and chord, and this
             ' applies to ArcOpen too when its fill is visible.
             If style_arc = mdlDrawInfo.Enum_DrawInfoPrimitive.ArcClosedByCenter Then
-                GL.Vertex2(centerX_mm * 10, centerY_mm * 10)
+                GL.Vertex2(centerX_mm * PxInMm, centerY_mm * PxInMm)
             End If
 
             'Triangles
@@ -1044,7 +1044,7 @@ Public Class frm_project
                 Dim x As Double = Math.Cos(angle)
                 Dim y As Double = Math.Sin(angle)
 
-                GL.Vertex2(centerX_mm * 10 + radiusX_mm * 10 * x, centerY_mm * 10 + radiusY_mm * 10 * y)
+                GL.Vertex2(centerX_mm * PxInMm + radiusX_mm * PxInMm * x, centerY_mm * PxInMm + radiusY_mm * PxInMm * y)
             Next
             GL.End()
         End If
@@ -1071,14 +1071,14 @@ Public Class frm_project
             End If
 
             If style_arc = mdlDrawInfo.Enum_DrawInfoPrimitive.ArcClosedByCenter Then
-                GL.Vertex2(centerX_mm * 10, centerY_mm * 10)
+                GL.Vertex2(centerX_mm * PxInMm, centerY_mm * PxInMm)
             End If
             For i As Integer = 0 To segments
                 Dim angle As Double = MathHelper.DegreesToRadians(arc_start) + i * MathHelper.DegreesToRadians(arc_size) / segments
                 Dim x As Double = Math.Cos(angle)
                 Dim y As Double = Math.Sin(angle)
 
-                GL.Vertex2(centerX_mm * 10 + radiusX_mm * 10 * x, centerY_mm * 10 + radiusY_mm * 10 * y)
+                GL.Vertex2(centerX_mm * PxInMm + radiusX_mm * PxInMm * x, centerY_mm * PxInMm + radiusY_mm * PxInMm * y)
             Next
             GL.End()
 

@@ -10,7 +10,7 @@ Module mdl_tool_coord
     ''' </summary>
     Public Function ToolCoord_PxToMm(ByVal px As Single) As Single
 
-        Return NormalizeMm(px / 10)
+        Return NormalizeMm(px / PxInMm)
 
     End Function
 
