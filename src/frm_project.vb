@@ -597,10 +597,8 @@ Public Class frm_project
                         pt_vertices.Add(New PointF(obj.XY.X + xywhr.X1, obj.XY.Y + xywhr.Y1))
                     Next
                     'Prepare Indices
-                    Dim pt_indices As New List(Of Integer)
-                    ' DrawPolygon reads the returned indices in threes as triangles, and the empty
-                    ' list made above is discarded.
-                    pt_indices = ToolGL_Triangulate(pt_vertices)
+                    ' DrawPolygon reads the returned indices in threes as triangles.
+                    Dim pt_indices As List(Of Integer) = ToolGL_Triangulate(pt_vertices)
                     DrawPolygon(pt_vertices, pt_indices, draw_info.StyleColor, draw_info.StyleShape)
                 End If
 
