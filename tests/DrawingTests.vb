@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 7, 8 and 9: drawing, placing and editing through the toolbox, the style toolbar and the
+''' Drawing, placing and editing through the toolbox, the style toolbar and the
 ''' project window's own mouse and key handlers, fed with window points.
 ''' </summary>
 Public Class DrawingTests
@@ -52,7 +52,7 @@ Public Class DrawingTests
     End Function
 
     <Fact>
-    Public Sub Job7_ShapesTextAndImage_AreDrawnWithTheToolbox()
+    Public Sub ShapesTextAndImage_AreDrawnWithTheToolbox()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         UI.Run(Sub()
@@ -109,7 +109,7 @@ Public Class DrawingTests
     End Function
 
     <Fact>
-    Public Sub Job8_EveryToolboxButton_PlacesItsObject()
+    Public Sub EveryToolboxButton_PlacesItsObject()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         Dim leafs = UI.Run(Function() Leaves(m.tool_obj.Items).ToList())
@@ -150,7 +150,7 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_SelectMoveRotateFlipOrderDelete()
+    Public Sub SelectMoveRotateFlipOrderDelete()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         UI.Run(Sub()
@@ -200,7 +200,7 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_BringForward_MovesAdjacentSelectedObjectsUpAsOne()
+    Public Sub BringForward_MovesAdjacentSelectedObjectsUpAsOne()
         Dim prj = UI.NewProject()
         UI.Run(Sub()
                    For x = 0 To 60 Step 30
@@ -220,7 +220,7 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_Styles_ApplyToTheSelectedShapeAndText()
+    Public Sub Styles_ApplyToTheSelectedShapeAndText()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         Dim dialog = AnswerText("Styled")
@@ -265,7 +265,7 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_DoubleClick_EditsPropertiesAndText_EvenOfARotatedText()
+    Public Sub DoubleClick_EditsPropertiesAndText_EvenOfARotatedText()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         Dim dialog = AnswerText("A long line of text")
@@ -311,7 +311,7 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_PointEditAndOpacity_DragAndAS()
+    Public Sub PointEditAndOpacity_DragAndAS()
         Dim prj = UI.NewProject()
         Dim m = UI.Main
         UI.Run(Sub()

@@ -3,7 +3,7 @@ Imports T = ValleTro.mdl_Object.Enum_ObjType
 Imports S = ValleTro.mdlDrawInfo.Enum_DrawInfoState
 
 ''' <summary>
-''' Job 10: the simulation started from the toolbar, driven by mouse clicks on the drawing, with
+''' The simulation started from the toolbar, driven by mouse clicks on the drawing, with
 ''' its rules, faults, start checks and log window. Objects are placed as a user places them:
 ''' toolbox button, then a click in the drawing raised as glc mouse events.
 ''' </summary>
