@@ -28,14 +28,10 @@ Partial Public Class clsProject
 
 #Region "XML"
 
-    ' Set by SetXML when the file format version is not accepted.
-    Private xml_rejected As Boolean = False
-
     Public Sub Open(full_path As String)
         Dim previous_path As String = FullPath
         FullPath = full_path
-        SetXML()
-        If xml_rejected Then FullPath = previous_path
+        If Not SetXML() Then FullPath = previous_path
     End Sub
 
     Public Function Save() As Boolean
@@ -149,9 +145,11 @@ Partial Public Class clsProject
         Return xml_doc
     End Function
 
-    Private Sub SetXML()
+    ''' <summary>
+    ''' False when the file format version is not accepted and nothing was loaded.
+    ''' </summary>
+    Private Function SetXML() As Boolean
 
-        xml_rejected = False
         Dim xml_doc As New XmlDocument
         xml_doc.Load(FullPath)
 
@@ -160,8 +158,7 @@ Partial Public Class clsProject
         ' rejected file leaves the project unchanged.
         If root.GetAttribute("DocVersion") <> "1.0" Then
             MessageBox.Show("This project cannot be opened because its file format is not supported by the current version of the software.", "ValleTro", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            xml_rejected = True
-            Exit Sub
+            Return False
         End If
 
         Dim elm_project As XmlElement
@@ -198,7 +195,8 @@ Partial Public Class clsProject
             End If
         Next
 
-    End Sub
+        Return True
+    End Function
 
 #End Region
 
