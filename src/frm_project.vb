@@ -113,14 +113,11 @@ Public Class frm_project
                 "ValleTro",
                 MessageBoxButtons.YesNoCancel,
                 MessageBoxIcon.Exclamation)
-            If oMessageBoxWarning = Windows.Forms.DialogResult.Yes Then
-                Project.Save()
-                MouseCursor_HideShow(True)
-                MainForm.ToolProject_Reset() 'Important if the Project is currently Running
-            ElseIf oMessageBoxWarning = Windows.Forms.DialogResult.Cancel Then
+            If oMessageBoxWarning = Windows.Forms.DialogResult.Cancel Then
                 ' Cancel keeps the window open.
                 e.Cancel = True
             Else
+                If oMessageBoxWarning = Windows.Forms.DialogResult.Yes Then Project.Save()
                 MouseCursor_HideShow(True)
                 MainForm.ToolProject_Reset() 'Important if the Project is currently Running
             End If
