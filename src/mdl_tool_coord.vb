@@ -199,14 +199,14 @@ Module mdl_tool_coord
             ' xy0 keeps the old X, because pt.Y is computed after pt.X has been overwritten.
             xy0 = pt.X
             pt.X = cx.X + (cx.Y - pt.Y)
-            pt.Y = cx.Y + (cx.X - xy0)
+            pt.Y = cx.Y - (cx.X - xy0)
         ElseIf rotation = mdl_Object.Enum_ObjRotation.Rotate180 Then
             pt.X = cx.X + (cx.X - pt.X)
             pt.Y = cx.Y + (cx.Y - pt.Y)
         ElseIf rotation = mdl_Object.Enum_ObjRotation.Rotate270 Then
             xy0 = pt.X
             pt.X = cx.X - (cx.Y - pt.Y)
-            pt.Y = cx.Y - (cx.X - xy0)
+            pt.Y = cx.Y + (cx.X - xy0)
         End If
 
     End Sub

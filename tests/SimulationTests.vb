@@ -135,18 +135,28 @@ Public Class SimulationTests
     <Fact>
     Public Sub Run_LampLightsOnlyWhileTheBreakerIsClickedOn_AndStopResets()
         Dim prj = UI.NewProject()
-        Dim breaker As clsObject = Nothing, lamp As clsObject = Nothing
+        Dim breaker As clsObject = Nothing, lamp As clsObject = Nothing, rotatedLamp As clsObject = Nothing
         UI.Run(Sub()
                    Supply(prj)
                    Dim parts = Column(prj, 10, T.Wiring_MiniatureCircuitBreaker1P, "Q1", T.Wiring_SignalingLampRed, "H1")
                    breaker = parts(0) : lamp = parts(1)
                    ' A thermal relay anywhere in the project once ended the loop on its first pass.
                    Place(prj, T.Wiring_ProtectionThermalRelay3P, 60, 30, "F1")
+                   ' A switch turned clockwise: common "L" at 15,10 and contact 1 at 25,5, as drawn.
+                   Tool(T.Wiring_SwitchSPDT).PerformClick()
+                   UI.Main.tool_stylerotate_cw.PerformClick()
+                   Click(prj, 20, 10)
+                   prj.Project.Objects.Last.DrawID.Name = "S1"
+                   Wire(prj, T.Wiring_PowerLineL, 15, 0, 15, 10)
+                   Wire(prj, T.Wiring_PowerLineL, 25, 5, 30, 5, 30, 20)
+                   rotatedLamp = Place(prj, T.Wiring_SignalingLampRed, 30, 25, "H2")
+                   Wire(prj, T.Wiring_PowerLineN, 30, 30, 30, 60)
                End Sub)
         Run(prj)
         Assert.True(prj.Project.Running)
         Assert.True(LoopAlive(prj))
         Assert.Equal(S.State0, lamp.DrawInfoState)
+        Assert.True(WaitFor(Function() rotatedLamp.DrawInfoState = S.State1))
 
         UI.Run(Sub() Click(prj, 10, 10))
         Assert.Equal(S.State1, breaker.DrawInfoState)
